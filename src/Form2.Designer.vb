@@ -1,0 +1,57 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents alarm01 As System.Windows.Forms.Label
+    Friend WithEvents Roll_EXP_Level As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_Cmd As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_P As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_I As System.Windows.Forms.TextBox
+    Friend WithEvents Roll_D As System.Windows.Forms.TextBox
+    Friend WithEvents slide_Roll_D As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_P As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_EXP_Level As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_I As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents UltraTabPageControl17 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents alarm10 As System.Windows.Forms.Label
+    Friend WithEvents alarm09 As System.Windows.Forms.Label
+    Friend WithEvents alarm08 As System.Windows.Forms.Label
+    Friend WithEvents alarm07 As System.Windows.Forms.Label
+    Friend WithEvents alarm06 As System.Windows.Forms.Label
+    Friend WithEvents slide32 As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_D As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_I As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_P As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Ele_Cmd As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents Main_8_5 As System.Windows.Forms.Label
+    Friend WithEvents Ele_D As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_I As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_P As System.Windows.Forms.TextBox
+    Friend WithEvents Ele_Cmd As System.Windows.Forms.TextBox
+    Friend WithEvents P1_t02 As System.Windows.Forms.TextBox
+    Friend WithEvents Main_8_4 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_3 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_2 As System.Windows.Forms.Label
+    Friend WithEvents Main_8_1 As System.Windows.Forms.Label
+    Friend WithEvents UltraTabPageControl18 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl19 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl20 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl21 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents alarm22 As System.Windows.Forms.Label
+    Friend WithEvents alarm21 As System.Windows.Forms.Label
+    Friend WithEvents alarm20 As System.Windows.Forms.Label
+    Friend WithEvents alarm19 As System.Windows.Forms.Label
+    Friend WithEvents alarm17 As System.Windows.Forms.Label
+    Friend WithEvents alarm16 As System.Windows.Forms.Label
+    Friend WithEvents slide_Bell_Delay As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Piro_Opt As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Roll_Ele_Comp As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Back As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Bell As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Hiller As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents Roll_Ele_Comp As System.Windows.Forms.TextBox
+    Friend WithEvents Main_10_4 As System.Windows.Forms.Label
+    Friend WithEvents Bell_Delay As System.Windows.Forms.TextBox
+    Friend WithEvents Piro_Opt As System.Windows.Forms.TextBox
+    Friend WithEvents Bell As System.Windows.Forms.TextBox
+    Friend WithEvents Hiller As System.Windows.Forms.TextBox
+End Class

@@ -7,6 +7,19 @@ Imports System.IO
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
+    Public User_Change_Data_Flg As Boolean
+    ' The Piro, Bell delay and RPM switch states, set by PictureBox3, PictureBox4 and PictureBox39.
+    Public _i As Boolean
+    Public _j As Boolean
+    Public _k As Boolean
+    Public recall_dataSep As String()
+    Public Heli_Type As Byte
+    Public factory_flg As Boolean
+    Public flg_from_combobox As Boolean
+    Public link_chk_flg As Boolean
+    ' The captions that PictureBox39_Click puts on Main_9_8.
+    Public Main_9_8_0_str As String = "RPM switch: On"
+    Public Main_9_8_1_str As String = "RPM switch: Off"
 
     Public Sub Collect_User_Data()
         Try
@@ -123,7 +136,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles recall.Click
         ' Factory mode recalls presets without asking. Otherwise a No answer leaves every field
         ' unchanged.
         If factory_flg = True Then

@@ -843,7 +843,7 @@ Partial Public Class Form2
     Private Sub Save_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
         right_reload()
     End Sub
-    Private Sub ComboBox2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.MouseHover
         ' Set on hover and cleared on leave, so the flag is true while the pointer rests on
         ' ComboBox2. MouseHover fires only after the pointer pauses, not on entry, while
         ' MouseLeave clears the flag at once.
@@ -851,7 +851,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub ComboBox2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox2.MouseLeave
         link_chk_flg = False
     End Sub
 

@@ -4,7 +4,7 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
     Public fname As String
-    Private file_na As String
+    Private file_na As String = "C:\My_setting\3GX"
     Public msgbox_num As Integer
     Private saFilePathArray() As String
     Private flg_file_exit As Boolean
@@ -38,7 +38,7 @@ Partial Public Class Form2
     ''' rest are 6 to 12. Any other selection, including a cleared one (Nothing), resets the box to
     ''' index 0 and shows no dialog.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.SelectedItem = "English" Then
             msgbox_num = 1
             Form_CH_Msg_01.PictureBox1.Image = My.Resources.ch_msg_01
@@ -137,7 +137,7 @@ Partial Public Class Form2
     ''' names. The first pass adds names of new .txt files, and the second drops names whose file is
     ''' gone.
     ''' </summary>
-    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick
         subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
         Dim FileCnt As Int16 : FileCnt = 0
         Dim i As UInt32
@@ -218,7 +218,7 @@ Partial Public Class Form2
     ''' Pro=0, Normal=1, Starter=2, User=3. For example, 450 Normal is 4*2+1 = 9. The same code goes
     ''' into button_back_image and User_Heli_Type.
     ''' </summary>
-    Private Sub _700_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _700_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _700_Pro.Click
         ' This must be set before Disable_Other_12_Button, which reads it to pick the highlighted
         ' button.
         button_back_image = 0
@@ -243,7 +243,7 @@ Partial Public Class Form2
         User_Heli_Type = 0
     End Sub
 
-    Private Sub _700_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _700_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _700_Normal.Click
         button_back_image = 1
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -258,7 +258,7 @@ Partial Public Class Form2
         User_Heli_Type = 1
     End Sub
 
-    Private Sub _700_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _700_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _700_Starter.Click
         button_back_image = 2
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -273,7 +273,7 @@ Partial Public Class Form2
         User_Heli_Type = 2
     End Sub
 
-    Private Sub _500_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _500_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _500_Pro.Click
         button_back_image = 4
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -289,7 +289,7 @@ Partial Public Class Form2
         User_Heli_Type = 4
     End Sub
 
-    Private Sub _500_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _500_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _500_Normal.Click
         button_back_image = 5
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -304,7 +304,7 @@ Partial Public Class Form2
         User_Heli_Type = 5
     End Sub
 
-    Private Sub _500_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _500_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _500_Starter.Click
         button_back_image = 6
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -319,7 +319,7 @@ Partial Public Class Form2
         User_Heli_Type = 6
     End Sub
 
-    Private Sub _450_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _450_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _450_Pro.Click
         button_back_image = 8
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -334,7 +334,7 @@ Partial Public Class Form2
         User_Heli_Type = 8
     End Sub
 
-    Private Sub _450_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _450_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _450_Normal.Click
         button_back_image = 9
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -349,7 +349,7 @@ Partial Public Class Form2
         User_Heli_Type = 9
     End Sub
 
-    Private Sub _450_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _450_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _450_Starter.Click
         button_back_image = 10
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -364,7 +364,7 @@ Partial Public Class Form2
         User_Heli_Type = 10
     End Sub
 
-    Private Sub _250_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _250_Pro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _250_Pro.Click
         button_back_image = 12
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -379,7 +379,7 @@ Partial Public Class Form2
         User_Heli_Type = 12
     End Sub
 
-    Private Sub _250_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _250_Normal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _250_Normal.Click
         button_back_image = 13
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -394,7 +394,7 @@ Partial Public Class Form2
         User_Heli_Type = 13
     End Sub
 
-    Private Sub _250_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub _250_Starter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _250_Starter.Click
         button_back_image = 14
         Call Disable_Other_12_Button()
         Call fold_setting()
@@ -605,7 +605,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' While next_click_Flg is set, tab changes leave qq untouched.
     ''' </summary>
-    Private Sub Line_Tab_Group_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub Line_Tab_Group_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Line_Tab_Group.SelectedTabChanged
         If next_click_Flg = True Then
             Exit Sub
         End If

@@ -308,7 +308,7 @@ Partial Public Class Form2
     ''' Keeps the buttons, videos and counters in step with the main tab. Each counter is set to 1,
     ''' which matches the state after Next has shown that tab's first page.
     ''' </summary>
-    Private Sub Main_Group_SelectedTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub Main_Group_SelectedTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Main_Group.SelectedTabChanged
 
         Update_Btn.Visible = False
 
@@ -608,7 +608,7 @@ Partial Public Class Form2
         End If
 
     End Sub
-    Private Sub Readl_Btn_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Readl_Btn_Click(sender As System.Object, e As System.EventArgs) Handles Read_Btn.Click
         show_adv_setting_only()
         Read_Btn_Click = True
         read_btn_click_for_user_Flg = True

@@ -137,17 +137,19 @@ Partial Public Class Form2
     ''' names. The first pass adds names of new .txt files, and the second drops names whose file is
     ''' gone.
     ''' </summary>
-    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick
+    Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseDown
+        ' Mono's ComboBox raises MouseDown but never MouseClick, so the list is refreshed on both.
         subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
         Dim FileCnt As Int16 : FileCnt = 0
         Dim i As UInt32
         If flg_file_exit = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             For i = 0 To tmpFileName.GetUpperBound(0)
-                ' A name is the text after the last "\" with ".txt" removed. For "C:\x\my.txt",
+                ' A name is the text after the last path separator ("\" on Windows, "/" under Mono)
+                ' with ".txt" removed. For "C:\x\my.txt",
                 ' InStrRev gives 5 and the length is 11, so Right takes 6 chars, "my.txt", leaving
                 ' "my". Replace is case sensitive, so a ".TXT" file keeps that suffix in its name.
-                FileCnt = InStrRev(saFilePathArray(i), "\")
+                FileCnt = InStrRev(saFilePathArray(i), Path.DirectorySeparatorChar)
                 tmpFileName(i) = Replace(Strings.Right(saFilePathArray(i), saFilePathArray(i).Length - FileCnt), ".txt", "")
                 Dim flg_repeat As Boolean = False
                 ' Starts at 2 so the fixed entries are never compared. Together with the check
@@ -175,7 +177,7 @@ Partial Public Class Form2
             FileCnt = 0 : i = 0
             For i = 0 To tmpFileName.GetUpperBound(0)
                 Dim LastNum As Int16
-                LastNum = InStrRev(saFilePathArray(i), "\")
+                LastNum = InStrRev(saFilePathArray(i), Path.DirectorySeparatorChar)
                 tmpFileName(i) = Replace(Strings.Right(saFilePathArray(i), saFilePathArray(i).Length - LastNum), ".txt", "")
             Next i
             ' r holds the indexes of stale items, at most 101 of them.

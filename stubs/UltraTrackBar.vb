@@ -8,6 +8,7 @@ Namespace Infragistics.Win.UltraWinEditors
 
         Private ReadOnly _bar As New TrackBar With {.Dock = DockStyle.Fill, .TickStyle = TickStyle.None}
         Private ReadOnly _appearance As New TrackBarAppearance(Me)
+        Private _keepingInRange As Boolean
 
         ''' <summary>Raised only when the value changes.</summary>
         Public Event ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -15,7 +16,7 @@ Namespace Infragistics.Win.UltraWinEditors
         Public Sub New()
             Padding = New Padding(3)
             Controls.Add(_bar)
-            AddHandler _bar.ValueChanged, Sub(sender, e) RaiseEvent ValueChanged(Me, e)
+            AddHandler _bar.ValueChanged, Sub(sender, e) If Not _keepingInRange Then RaiseEvent ValueChanged(Me, e)
         End Sub
 
         ''' <summary>Throws, as TrackBar does, for a value outside Minimum..Maximum.</summary>
@@ -34,6 +35,7 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(ByVal value As Integer)
                 _bar.Minimum = value
+                KeepInRange()
             End Set
         End Property
 
@@ -43,8 +45,16 @@ Namespace Infragistics.Win.UltraWinEditors
             End Get
             Set(ByVal value As Integer)
                 _bar.Maximum = value
+                KeepInRange()
             End Set
         End Property
+
+        ''' <summary>Moves the value into a new range without raising ValueChanged, as .NET's TrackBar does.</summary>
+        Private Sub KeepInRange()
+            _keepingInRange = True
+            _bar.Value = Math.Min(Math.Max(_bar.Value, _bar.Minimum), _bar.Maximum)
+            _keepingInRange = False
+        End Sub
 
         Public ReadOnly Property Appearance As TrackBarAppearance
             Get

@@ -139,7 +139,6 @@ Namespace Infragistics.Win.UltraWinTabControl
                             If _owner.Tabs(i).Visible Then place += 1
                         Next
                         _owner.TabPages.Insert(place, _tabPage)
-                        If Selected Then _owner.SelectedTab = _tabPage
                     End Sub)
             End Set
         End Property

@@ -246,14 +246,16 @@ Public Class JobTests
             Sub(f)
                 f.show_adv_setting_only()
                 f.Main_Group.Tabs(9).Selected = True
-                f.ComboBox2.SelectedIndex = 1
-                Assert.NotNull(Confirm(Sub() f.recall.PerformClick(), True))
-                Dim preset = Global.OBVOLIN.My.Resources.default_2.Split(","c)
-                Assert.Equal(preset(9), f.Roll_Cmd.Text)
-                Assert.Equal(preset(7), f.Bell.Text)
-                Assert.True(f.color_check())
-                Assert.False(f.alarm16.Visible Or f.alarm17.Visible)
-                Assert.True(f.Pro_value.Enabled)
+                For Each entry In {0, 1}
+                    f.ComboBox2.SelectedIndex = entry
+                    Assert.NotNull(Confirm(Sub() f.recall.PerformClick(), True))
+                    Dim preset = If(entry = 0, Global.OBVOLIN.My.Resources._default, Global.OBVOLIN.My.Resources.default_2).Split(","c)
+                    Assert.Equal(preset(9), f.Roll_Cmd.Text)
+                    Assert.Equal(preset(7), f.Bell.Text)
+                    Assert.True(f.color_check())
+                    Assert.False(f.alarm16.Visible Or f.alarm17.Visible)
+                    Assert.True(f.Pro_value.Enabled)
+                Next
             End Sub)
     End Sub
 

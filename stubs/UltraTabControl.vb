@@ -4,6 +4,7 @@
 ' SelectedTabChanged when one is selected, in code or by a click on its header.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
+Imports System.Linq
 
 Namespace Infragistics.Win.UltraWinTabControl
 
@@ -63,9 +64,8 @@ Namespace Infragistics.Win.UltraWinTabControl
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             If _showing OrElse MyBase.SelectedTab Is Nothing Then Return
-            For Each tab As UltraTab In _tabs
-                If tab.TabPage Is MyBase.SelectedTab Then SelectTab(tab)
-            Next
+            Dim clicked As UltraTab = _tabs.First(Function(tab) tab.TabPage Is MyBase.SelectedTab)
+            SelectTab(clicked)
         End Sub
     End Class
 

@@ -141,7 +141,7 @@ Partial Public Class Form2
         ' Mono's ComboBox raises MouseDown but never MouseClick, so the list is refreshed on both.
         subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
         Dim FileCnt As Int16 : FileCnt = 0
-        Dim i As UInt32
+        Dim i As Integer
         If flg_file_exit = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             For i = 0 To tmpFileName.GetUpperBound(0)
@@ -185,7 +185,7 @@ Partial Public Class Form2
             Dim FileCnt_b As UInt16 = 0
             For b = 2 To ComboBox2.Items.Count - 1
                 Dim flg_repeat As Boolean = False
-                For u As UInt16 = 0 To tmpFileName.GetUpperBound(0)
+                For u As Integer = 0 To tmpFileName.GetUpperBound(0)
                     If ComboBox2.Items.Item(b) = tmpFileName(u) Then
                         flg_repeat = True
                     End If

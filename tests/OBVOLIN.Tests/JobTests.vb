@@ -268,6 +268,11 @@ Public Class JobTests
                 GetType(Form2).GetField("file_na", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir)
                 Raise(f.ComboBox2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                 Assert.Equal({"Default 1", "Default 2", "heli"}, f.ComboBox2.Items.Cast(Of String)())
+                ' A folder with files but no .txt drops the stale name.
+                IO.File.Delete(Path.Combine(dir, "heli.txt"))
+                IO.File.WriteAllText(Path.Combine(dir, "notes.dat"), "")
+                Raise(f.ComboBox2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                Assert.Equal({"Default 1", "Default 2"}, f.ComboBox2.Items.Cast(Of String)())
             End Sub)
         Directory.Delete(dir, True)
     End Sub

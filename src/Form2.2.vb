@@ -31,9 +31,8 @@ Partial Public Class Form2
         ' set the error state for non-numeric text.
         Try
             ' Int truncates toward negative infinity, so "45.7" is checked as 45 and "-0.5" as -1.
-            ' Text outside the Int16 range, such as "40000", throws here and is caught, so neither
-            ' the range flag nor the slider is updated.
-            Dim max_ As Int16 = Int(Roll_P.Text)
+            ' Held as Double, so a large entry such as "40000" is flagged too.
+            Dim max_ As Double = Int(Roll_P.Text)
             ' Bounds are inclusive: 30 and 100 pass.
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Roll_P, "Over Range.")
@@ -75,7 +74,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Roll_I.Text)
+            Dim max_ As Double = Int(Roll_I.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Roll_I, "Over Range.")
                 Pro_value.Enabled = False
@@ -108,7 +107,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Roll_D.Text)
+            Dim max_ As Double = Int(Roll_D.Text)
             ' Roll_D, Ele_D, Yaw_D, Yaw_Comp and RPM_Gain accept 0 to 100. The other gains start
             ' at 30.
             If max_ < 0 Or max_ > 100 Then
@@ -151,7 +150,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Roll_EXP_Level.Text)
+            Dim max_ As Double = Int(Roll_EXP_Level.Text)
             ' Expo level runs from 0 to 5 inclusive.
             If max_ < 0 Or max_ > 5 Then
                 ErrorProvider1.SetError(Roll_EXP_Level, "Over Range.")
@@ -200,7 +199,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Ele_Cmd.Text)
+            Dim max_ As Double = Int(Ele_Cmd.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Ele_Cmd, "Over Range.")
                 Pro_value.Enabled = False
@@ -239,7 +238,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Ele_P.Text)
+            Dim max_ As Double = Int(Ele_P.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Ele_P, "Over Range.")
                 Pro_value.Enabled = False
@@ -274,7 +273,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Ele_I.Text)
+            Dim max_ As Double = Int(Ele_I.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Ele_I, "Over Range.")
                 Pro_value.Enabled = False
@@ -309,7 +308,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Ele_D.Text)
+            Dim max_ As Double = Int(Ele_D.Text)
             If max_ < 0 Or max_ > 100 Then
                 ErrorProvider1.SetError(Ele_D, "Over Range.")
                 Pro_value.Enabled = False
@@ -350,7 +349,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(P1_t02.Text)
+            Dim max_ As Double = Int(P1_t02.Text)
             If max_ < 0 Or max_ > 5 Then
                 ErrorProvider1.SetError(P1_t02, "Over Range.")
                 Pro_value.Enabled = False
@@ -392,7 +391,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Yaw_Cmd.Text)
+            Dim max_ As Double = Int(Yaw_Cmd.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Yaw_Cmd, "Over Range.")
                 Pro_value.Enabled = False
@@ -426,7 +425,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Yaw_P.Text)
+            Dim max_ As Double = Int(Yaw_P.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Yaw_P, "Over Range.")
                 Pro_value.Enabled = False
@@ -460,7 +459,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Yaw_I.Text)
+            Dim max_ As Double = Int(Yaw_I.Text)
             If max_ < 30 Or max_ > 100 Then
                 ErrorProvider1.SetError(Yaw_I, "Over Range.")
                 Pro_value.Enabled = False
@@ -495,7 +494,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Yaw_D.Text)
+            Dim max_ As Double = Int(Yaw_D.Text)
             If max_ < 0 Or max_ > 100 Then
                 ErrorProvider1.SetError(Yaw_D, "Over Range.")
                 Pro_value.Enabled = False
@@ -530,7 +529,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Yaw_Comp.Text)
+            Dim max_ As Double = Int(Yaw_Comp.Text)
             If max_ < 0 Or max_ > 100 Then
                 ErrorProvider1.SetError(Yaw_Comp, "Over Range.")
                 Pro_value.Enabled = False
@@ -568,7 +567,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(RPM_Gain.Text)
+            Dim max_ As Double = Int(RPM_Gain.Text)
             If max_ < 0 Or max_ > 100 Then
                 ErrorProvider1.SetError(RPM_Gain, "Over Range.")
 
@@ -629,7 +628,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Int16 = Int(Hiller.Text)
+            Dim max_ As Double = Int(Hiller.Text)
 
             If max_ < 30 Or max_ > 80 Then
                 ErrorProvider1.SetError(Hiller, "Over Range.")

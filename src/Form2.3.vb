@@ -62,7 +62,7 @@ Partial Public Class Form2
             ' Int rounds down before the range test, so "80.9" counts as 80 and passes, while
             ' "29.9" counts as 29 and fails. Non-numeric text makes this conversion throw, and the
             ' catch ends the handler with the "Not a numeric value." error already shown.
-            Dim a As Int16 = Int(Bell.Text)
+            Dim a As Double = Int(Bell.Text)
             If a < 30 Or a > 80 Then
                 ErrorProvider1.SetError(Bell, "Over Range.")
                 Pro_value.Enabled = False
@@ -144,7 +144,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Rud_ACC.Text)
+            Dim a As Double = Int(Rud_ACC.Text)
             If a < 0 Or a > 100 Then
                 ErrorProvider1.SetError(Rud_ACC, "Over Range.")
                 Pro_value.Enabled = False
@@ -184,7 +184,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Back.Text)
+            Dim a As Double = Int(Back.Text)
 
 
             If a < 10 Or a > 100 Then
@@ -221,7 +221,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Roll_Ele_Comp.Text)
+            Dim a As Double = Int(Roll_Ele_Comp.Text)
             If a < 20 Or a > 100 Then
                 ErrorProvider1.SetError(Roll_Ele_Comp, "Over Range.")
                 Pro_value.Enabled = False
@@ -261,7 +261,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Piro_Opt.Text)
+            Dim a As Double = Int(Piro_Opt.Text)
 
 
             If a < 20 Or a > 100 Then
@@ -303,7 +303,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Bell_Delay.Text)
+            Dim a As Double = Int(Bell_Delay.Text)
 
 
             If a < 0 Or a > 100 Then
@@ -346,7 +346,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Piro_Flag.Text)
+            Dim a As Double = Int(Piro_Flag.Text)
             If a < 0 Or a > 1 Then
                 ErrorProvider1.SetError(Piro_Flag, "Over Range.")
                 Pro_value.Enabled = False
@@ -375,7 +375,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Int16 = Int(Bell_Delay_Flag.Text)
+            Dim a As Double = Int(Bell_Delay_Flag.Text)
             If a < 0 Or a > 1 Then
                 ErrorProvider1.SetError(Bell_Delay_Flag, "Over Range.")
                 Pro_value.Enabled = False

@@ -517,10 +517,10 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim iint As Short = 0
+            Dim iint As Double = 0
 
             ' Int rounds down, so 55.7 becomes 55.
-            iint = CType(Int(Roll_Cmd.Text), Short)
+            iint = CType(Int(Roll_Cmd.Text), Double)
             If iint < 30 Or iint > 100 Then
                 ErrorProvider1.SetError(Roll_Cmd, "Over Range.")
                 Pro_value.Enabled = False

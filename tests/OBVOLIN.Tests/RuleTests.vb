@@ -42,7 +42,7 @@ Public Class RuleTests
                 Dim t = Field(Of TextBox)(f, box)
                 Dim s = If(slider Is Nothing, Nothing, Field(Of Infragistics.Win.UltraWinEditors.UltraTrackBar)(f, slider))
                 Dim last As Integer = If(s Is Nothing, 0, s.Value)
-                For Each v In {min - 1, min, max + 1, max}
+                For Each v In {min - 1, min, max + 1, 40000, max}
                     t.Text = v.ToString()
                     Dim good As Boolean = v >= min And v <= max
                     Assert.Equal(If(good, "", "Over Range."), f.ErrorProvider1.GetError(t))

@@ -20,10 +20,11 @@ Partial Public Class Form2
             ErrorProvider1.SetError(Roll_P, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
-            ' Clears the message and re-enables Pro_value. The range check below runs afterwards,
-            ' so a numeric but out-of-range value disables it again.
+            ' Clears the message and re-enables Pro_value unless another box is still flagged. The
+            ' range check below runs afterwards, so a numeric but out-of-range value disables it
+            ' again.
             ErrorProvider1.SetError(Roll_P, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm02.Visible = False
         End If
 
@@ -69,7 +70,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Roll_I, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm03.Visible = False
         End If
 
@@ -102,7 +103,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Roll_D, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm04.Visible = False
         End If
 
@@ -145,7 +146,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Roll_EXP_Level, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm05.Visible = False
         End If
 
@@ -194,7 +195,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Ele_Cmd, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm06.Visible = False
         End If
 
@@ -233,7 +234,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Ele_P, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm07.Visible = False
         End If
 
@@ -268,7 +269,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Ele_I, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm08.Visible = False
         End If
 
@@ -303,7 +304,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Ele_D, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm09.Visible = False
         End If
 
@@ -344,7 +345,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(P1_t02, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm10.Visible = False
         End If
 
@@ -386,7 +387,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Yaw_Cmd, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm11.Visible = False
         End If
 
@@ -420,7 +421,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Yaw_P, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm12.Visible = False
         End If
 
@@ -454,7 +455,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Yaw_I, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm13.Visible = False
         End If
 
@@ -489,7 +490,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Yaw_D, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm14.Visible = False
         End If
 
@@ -524,7 +525,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Yaw_Comp, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm15.Visible = False
         End If
 
@@ -562,7 +563,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(RPM_Gain, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm23.Visible = False
         End If
 
@@ -623,7 +624,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Hiller, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm16.Visible = False
         End If
 
@@ -657,11 +658,16 @@ Partial Public Class Form2
         ' The limits are inclusive. For example, 40 + 39 = 79 passes, while 40 + 38 = 78 and 80 +
         ' 72 = 152 are flagged.
         If sum > 151 Or sum < 79 Then
-            ' This only flags the pair. Pro_value keeps the state set above.
+            ' A pair outside the band blocks Pro_value like a range failure.
             ErrorProvider1.SetError(Hiller, "79<She+Bell<151")
             alarm16.Text = "79<She+Bell<151"
             alarm16.Visible = True
-
+            Pro_value.Enabled = False
+        ElseIf ErrorProvider1.GetError(Bell) Like "79<*" Then
+            ' The pair passes now, so the sum mark left on Bell by the earlier pair is cleared.
+            ErrorProvider1.SetError(Bell, "")
+            alarm17.Visible = False
+            Pro_value.Enabled = No_Error_Left()
         End If
 
 

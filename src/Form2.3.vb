@@ -32,6 +32,7 @@ Partial Public Class Form2
             ErrorProvider1.SetError(Hiller, "79< She+Bell <151")
             alarm16.Text = "79<She+Bell<151"
             alarm16.Visible = True
+            Pro_value.Enabled = False
             Exit Sub
         End If
 
@@ -45,15 +46,15 @@ Partial Public Class Form2
     Private Sub P1_t08_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell.TextChanged
 
         User_Change_Data_Flg = True
-        ' The numeric check clears the error and re-enables Pro_value first, so the range test
-        ' below must come after it to disable Pro_value again. Swapping them would leave the save
-        ' button enabled for out-of-range input.
+        ' The numeric check clears the error and re-enables Pro_value first (unless another box is
+        ' still flagged), so the range test below must come after it to disable Pro_value again.
+        ' Swapping them would leave the save button enabled for out-of-range input.
         If IsNumeric(Bell.Text) = False Then
             ErrorProvider1.SetError(Bell, "Not a numeric value.")
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Bell, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm17.Visible = False
 
         End If
@@ -99,7 +100,13 @@ Partial Public Class Form2
             ErrorProvider1.SetError(Bell, "79< She+Bell <151")
             alarm17.Text = "79<She+Bell<151"
             alarm17.Visible = True
+            Pro_value.Enabled = False
             Exit Sub
+        ElseIf ErrorProvider1.GetError(Hiller) Like "79<*" Then
+            ' The pair passes now, so the sum mark left on Hiller by the earlier pair is cleared.
+            ErrorProvider1.SetError(Hiller, "")
+            alarm16.Visible = False
+            Pro_value.Enabled = No_Error_Left()
         End If
 
     End Sub
@@ -121,6 +128,7 @@ Partial Public Class Form2
             ErrorProvider1.SetError(Bell, "79< She+Bell <151")
             alarm17.Text = "79<She+Bell<151"
             alarm17.Visible = True
+            Pro_value.Enabled = False
             Exit Sub
         End If
 
@@ -139,7 +147,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Rud_ACC, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm18.Visible = False
         End If
 
@@ -179,7 +187,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Back, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm19.Visible = False
         End If
 
@@ -216,7 +224,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Roll_Ele_Comp, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm20.Visible = False
         End If
 
@@ -255,7 +263,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Piro_Opt, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
 
             alarm21.Visible = False
         End If
@@ -298,7 +306,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Bell_Delay, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm22.Visible = False
         End If
 
@@ -341,7 +349,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Piro_Flag, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
 
         End If
 
@@ -370,7 +378,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Bell_Delay_Flag, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
 
         End If
 

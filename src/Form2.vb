@@ -500,6 +500,18 @@ Partial Public Class Form2
 
     End Function
     ''' <summary>
+    ''' True when none of the checked boxes still carries an ErrorProvider1 message. Each text
+    ''' handler clears only its own box, so Pro_value is enabled again only when this holds.
+    ''' </summary>
+    Private Function No_Error_Left() As Boolean
+        For Each box As TextBox In {Roll_Cmd, Roll_P, Roll_I, Roll_D, Roll_EXP_Level, Ele_Cmd, Ele_P, Ele_I, Ele_D, P1_t02,
+                                    Yaw_Cmd, Yaw_P, Yaw_I, Yaw_D, Yaw_Comp, RPM_Gain, Hiller, Bell, Piro_Opt, Bell_Delay,
+                                    Back, Piro_Flag, Bell_Delay_Flag, Roll_Ele_Comp, Rud_ACC}
+            If ErrorProvider1.GetError(box) <> "" Then Return False
+        Next
+        Return True
+    End Function
+    ''' <summary>
     ''' Pro_value stays disabled while the text is non-numeric or outside 30 to 100 inclusive. A
     ''' non-numeric entry makes Int throw, so the colour and slider are left untouched.
     ''' </summary>
@@ -512,7 +524,7 @@ Partial Public Class Form2
             Pro_value.Enabled = False
         Else
             ErrorProvider1.SetError(Roll_Cmd, "")
-            Pro_value.Enabled = True
+            Pro_value.Enabled = No_Error_Left()
             alarm01.Visible = False
         End If
 

@@ -96,6 +96,11 @@ Public Class JobTests
                 Assert.Equal("Over Range.", f.ErrorProvider1.GetError(f.Roll_Cmd))
                 Assert.False(f.Pro_value.Enabled)
                 Assert.Equal(Color.Red, f.Roll_Cmd.ForeColor)
+                ' A good value in another box leaves Pro_value blocked while Roll_Cmd is flagged.
+                f.Roll_P.Text = "50"
+                Assert.False(f.Pro_value.Enabled)
+                f.Rud_ACC.Text = "50"
+                Assert.False(f.Pro_value.Enabled)
 
                 f.Roll_Cmd.Text = "55"
                 Assert.False(f.alarm01.Visible)
@@ -134,6 +139,11 @@ Public Class JobTests
                 Assert.True(f.alarm16.Visible)
                 Assert.Equal("79<She+Bell<151", f.alarm16.Text)
                 Assert.Equal("79<She+Bell<151", f.ErrorProvider1.GetError(f.Hiller))
+                Assert.False(f.Pro_value.Enabled)
+                ' Mending the pair from the other box clears the mark and unblocks Pro_value.
+                f.Bell.Text = "45"
+                Assert.Equal("", f.ErrorProvider1.GetError(f.Hiller))
+                Assert.True(f.Pro_value.Enabled)
             End Sub)
     End Sub
 

@@ -69,6 +69,7 @@ Public Class RuleTests
                 f.Hiller.Text = hiller.ToString()
                 f.Bell.Text = bell.ToString()
                 Assert.Equal(If(flagged, "79< She+Bell <151", ""), f.ErrorProvider1.GetError(f.Bell))
+                Assert.Equal(Not flagged, f.Pro_value.Enabled)
             End Sub)
     End Sub
 

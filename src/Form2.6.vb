@@ -134,7 +134,7 @@ Partial Public Class Form2
         End If
         ' Shell does not wait for the program to exit, so this form closes right after starting
         ' it.
-        Shell(filename, AppWinStyle.NormalFocus)
+        Shell("""" & filename & """", AppWinStyle.NormalFocus)
         Close()
     End Sub
 

@@ -532,7 +532,7 @@ Partial Public Class Form2
             Dim iint As Double = 0
 
             ' Int rounds down, so 55.7 becomes 55.
-            iint = CType(Int(Roll_Cmd.Text), Double)
+            iint = Int(Roll_Cmd.Text)
             If iint < 30 Or iint > 100 Then
                 ErrorProvider1.SetError(Roll_Cmd, "Over Range.")
                 Pro_value.Enabled = False

@@ -10,7 +10,7 @@ Partial Public Class Form2
     ''' Pro_value while flagged, and moves slide_Roll_P to the typed value. The other text handlers
     ''' follow the same pattern with their own bounds and alarm labels.
     ''' </summary>
-    Private Sub P1_t10_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_P.TextChanged
+    Private Sub Roll_P_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_P.TextChanged
         ' Set on every change, including text written back by the slider handler, so a slider move
         ' counts as a user edit too.
         User_Change_Data_Flg = True
@@ -42,7 +42,8 @@ Partial Public Class Form2
             End If
             ' Red marks the value as edited. It is reached only when the text parsed.
             Roll_P.ForeColor = Color.Red
-            ' When the slider value changes, slide18_ValueChanged1 runs and writes the text back.
+            ' When the slider value changes, slide_Roll_P_ValueChanged runs and writes the text
+            ' back.
             slide_Roll_P.Value = Int(Roll_P.Text)
         Catch ex As Exception
 
@@ -52,10 +53,10 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Mirrors the slider into Roll_P. That assignment raises P1_t10_TextChanged, so the range
+    ''' Mirrors the slider into Roll_P. That assignment raises Roll_P_TextChanged, so the range
     ''' check also runs for slider moves.
     ''' </summary>
-    Private Sub slide18_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_P.ValueChanged
+    Private Sub slide_Roll_P_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_P.ValueChanged
         User_Change_Data_Flg = True
         Roll_P.ForeColor = Color.Red
         ' Int drops any fraction of the slider value before it becomes text.
@@ -63,7 +64,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub p1_t11_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_I.TextChanged
+    Private Sub Roll_I_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_I.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Roll_I.Text) = False Then
             ErrorProvider1.SetError(Roll_I, "Not a numeric value.")
@@ -89,14 +90,14 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide19_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_I.ValueChanged
+    Private Sub slide_Roll_I_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_I.ValueChanged
         User_Change_Data_Flg = True
         Roll_I.ForeColor = Color.Red
         Roll_I.Text = Int(slide_Roll_I.Value)
 
     End Sub
 
-    Private Sub p1_t12_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_D.TextChanged
+    Private Sub Roll_D_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_D.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Roll_D.Text) = False Then
             ErrorProvider1.SetError(Roll_D, "Not a numeric value.")
@@ -124,7 +125,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide20_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_D.ValueChanged
+    Private Sub slide_Roll_D_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_D.ValueChanged
         User_Change_Data_Flg = True
         Roll_D.ForeColor = Color.Red
         Roll_D.Text = Int(slide_Roll_D.Value)
@@ -135,7 +136,7 @@ Partial Public Class Form2
     ''' Roll_EXP_Level and P1_t02 show the same value. Each text handler copies its text to the
     ''' other box, and each slider handler copies its value to the other slider.
     ''' </summary>
-    Private Sub p1_t01_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_EXP_Level.TextChanged
+    Private Sub Roll_EXP_Level_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_EXP_Level.TextChanged
         User_Change_Data_Flg = True
 
         ' Copied before validation, so the twin box also shows invalid text. The copy raises
@@ -166,7 +167,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide31_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_EXP_Level.ValueChanged
+    Private Sub slide_Roll_EXP_Level_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_EXP_Level.ValueChanged
         User_Change_Data_Flg = True
 
         ' Setting slide32 first raises slide32_ValueChanged. That handler sets this slider to the
@@ -187,7 +188,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Same 30 to 100 rule as Roll_P, with alarm06 as the flag.
     ''' </summary>
-    Private Sub P1_t14_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_Cmd.TextChanged
+    Private Sub Ele_Cmd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_Cmd.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Ele_Cmd.Text) = False Then
@@ -218,7 +219,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide14_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_Cmd.ValueChanged
+    Private Sub slide_Ele_Cmd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_Cmd.ValueChanged
         User_Change_Data_Flg = True
 
         Ele_Cmd.ForeColor = Color.Red
@@ -226,7 +227,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t15_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_P.TextChanged
+    Private Sub Ele_P_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_P.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Ele_P.Text) = False Then
@@ -253,7 +254,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide21_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_P.ValueChanged
+    Private Sub slide_Ele_P_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_P.ValueChanged
         User_Change_Data_Flg = True
 
         Ele_P.ForeColor = Color.Red
@@ -261,7 +262,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t16_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_I.TextChanged
+    Private Sub Ele_I_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_I.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Ele_I.Text) = False Then
@@ -288,7 +289,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide22_ValueChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_I.ValueChanged
+    Private Sub slide_Ele_I_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_I.ValueChanged
         User_Change_Data_Flg = True
 
         Ele_I.ForeColor = Color.Red
@@ -296,7 +297,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t17_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_D.TextChanged
+    Private Sub Ele_D_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ele_D.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Ele_D.Text) = False Then
@@ -323,7 +324,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide23_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_D.ValueChanged
+    Private Sub slide_Ele_D_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_D.ValueChanged
         User_Change_Data_Flg = True
 
         Ele_D.ForeColor = Color.Red
@@ -337,7 +338,7 @@ Partial Public Class Form2
     Private Sub P1_t02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles P1_t02.TextChanged
         User_Change_Data_Flg = True
 
-        ' Copied before validation, mirroring the copy in p1_t01_TextChanged.
+        ' Copied before validation, mirroring the copy in Roll_EXP_Level_TextChanged.
         Roll_EXP_Level.Text = P1_t02.Text
 
         If IsNumeric(P1_t02.Text) = False Then
@@ -379,7 +380,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Same 30 to 100 rule as Roll_P, with alarm11 as the flag.
     ''' </summary>
-    Private Sub P1_t19_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged
+    Private Sub Yaw_Cmd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Yaw_Cmd.Text) = False Then
@@ -406,14 +407,14 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide15_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.ValueChanged
+    Private Sub slide_Yaw_Cmd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.ValueChanged
         User_Change_Data_Flg = True
 
         Yaw_Cmd.ForeColor = Color.Red
         Yaw_Cmd.Text = Int(slide_Yaw_Cmd.Value)
     End Sub
 
-    Private Sub P1_t20_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_P.TextChanged
+    Private Sub Yaw_P_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_P.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Yaw_P.Text) = False Then
@@ -440,14 +441,14 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide28_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.ValueChanged
+    Private Sub slide_Yaw_P_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.ValueChanged
         User_Change_Data_Flg = True
 
         Yaw_P.ForeColor = Color.Red
         Yaw_P.Text = Int(slide_Yaw_P.Value)
     End Sub
 
-    Private Sub P1_t21_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_I.TextChanged
+    Private Sub Yaw_I_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_I.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Yaw_I.Text) = False Then
@@ -474,7 +475,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide29_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.ValueChanged
+    Private Sub slide_Yaw_I_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.ValueChanged
         User_Change_Data_Flg = True
 
         Yaw_I.ForeColor = Color.Red
@@ -482,7 +483,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t22_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_D.TextChanged
+    Private Sub Yaw_D_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_D.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Yaw_D.Text) = False Then
@@ -509,7 +510,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide30_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_D.ValueChanged
+    Private Sub slide_Yaw_D_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_D.ValueChanged
         User_Change_Data_Flg = True
 
         Yaw_D.ForeColor = Color.Red
@@ -517,7 +518,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t23_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Comp.TextChanged
+    Private Sub Yaw_Comp_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Yaw_Comp.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Yaw_Comp.Text) = False Then
@@ -544,7 +545,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide26_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Comp.ValueChanged
+    Private Sub slide_Yaw_Comp_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Comp.ValueChanged
         User_Change_Data_Flg = True
 
         Yaw_Comp.ForeColor = Color.Red
@@ -616,7 +617,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Hiller accepts 30 to 80 on its own. Together with Bell, its sum must stay within 79 to 151.
     ''' </summary>
-    Private Sub P1_t07_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hiller.TextChanged
+    Private Sub Hiller_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Hiller.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Hiller.Text) = False Then

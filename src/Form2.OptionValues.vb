@@ -9,7 +9,7 @@ Partial Public Class Form2
     ''' handler sets User_Change_Data_Flg, even when the change comes from code rather than a user
     ''' action.
     ''' </summary>
-    Private Sub slide16_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Hiller.ValueChanged
+    Private Sub slide_Hiller_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Hiller.ValueChanged
         User_Change_Data_Flg = True
         Hiller.ForeColor = Color.Red
         ' Int drops any fraction, so the box is given a whole number.
@@ -43,7 +43,7 @@ Partial Public Class Form2
     ''' Hiller 40 gives 85.5, which is stored as 86 (round to even).
     ''' </summary>
     Dim sum As UInt16
-    Private Sub P1_t08_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell.TextChanged
+    Private Sub Bell_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell.TextChanged
 
         User_Change_Data_Flg = True
         ' The numeric check clears the error and re-enables Pro_value first (unless another box is
@@ -111,10 +111,10 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide17_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Bell.ValueChanged
+    Private Sub slide_Bell_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Bell.ValueChanged
         User_Change_Data_Flg = True
         Bell.ForeColor = Color.Red
-        ' Setting Bell.Text runs P1_t08_TextChanged whenever the text differs. That handler
+        ' Setting Bell.Text runs Bell_TextChanged whenever the text differs. That handler
         ' re-validates Bell and runs its own sum check before the copy below runs.
         Bell.Text = Int(slide_Bell.Value)
 
@@ -139,7 +139,7 @@ Partial Public Class Form2
     ''' sequence, without a pair check. Their inclusive ranges are 0..100, 10..100, 20..100, 20..100
     ''' and 0..100. The alarm text is left unchanged; only its visibility is set.
     ''' </summary>
-    Private Sub P1_t24_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rud_ACC.TextChanged
+    Private Sub Rud_ACC_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rud_ACC.TextChanged
 
         User_Change_Data_Flg = True
         If IsNumeric(Rud_ACC.Text) = False Then
@@ -170,16 +170,16 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Setting Rud_ACC.Text runs P1_t24_TextChanged whenever the text differs, which validates the
+    ''' Setting Rud_ACC.Text runs Rud_ACC_TextChanged whenever the text differs, which validates the
     ''' value and copies it back to this slider.
     ''' </summary>
-    Private Sub slide27_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Rud_ACC.ValueChanged
+    Private Sub slide_Rud_ACC_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Rud_ACC.ValueChanged
         User_Change_Data_Flg = True
         Rud_ACC.ForeColor = Color.Red
         Rud_ACC.Text = Int(slide_Rud_ACC.Value)
     End Sub
 
-    Private Sub P1_t05_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Back.TextChanged
+    Private Sub Back_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Back.TextChanged
 
         User_Change_Data_Flg = True
         If IsNumeric(Back.Text) = False Then
@@ -211,13 +211,13 @@ Partial Public Class Form2
         End Try
     End Sub
 
-    Private Sub slide34_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Back.ValueChanged
+    Private Sub slide_Back_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Back.ValueChanged
         User_Change_Data_Flg = True
         Back.ForeColor = Color.Red
         Back.Text = Int(slide_Back.Value)
     End Sub
 
-    Private Sub P1_t06_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_Ele_Comp.TextChanged
+    Private Sub Roll_Ele_Comp_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Roll_Ele_Comp.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Roll_Ele_Comp.Text) = False Then
             ErrorProvider1.SetError(Roll_Ele_Comp, "Not a numeric value.")
@@ -244,7 +244,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide25_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Ele_Comp.ValueChanged
+    Private Sub slide_Roll_Ele_Comp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Ele_Comp.ValueChanged
         User_Change_Data_Flg = True
         Roll_Ele_Comp.ForeColor = Color.Red
         Roll_Ele_Comp.Text = Int(slide_Roll_Ele_Comp.Value)
@@ -254,7 +254,7 @@ Partial Public Class Form2
     ''' Piro_Opt and its slider are disabled while the Piro switch is off, but code can still write
     ''' this box and run the checks.
     ''' </summary>
-    Private Sub P1_t25_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Piro_Opt.TextChanged
+    Private Sub Piro_Opt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Piro_Opt.TextChanged
         User_Change_Data_Flg = True
 
 
@@ -289,7 +289,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub slide33_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
+    Private Sub slide_Piro_Opt_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
         User_Change_Data_Flg = True
         Piro_Opt.ForeColor = Color.Red
         Piro_Opt.Text = Int(slide_Piro_Opt.Value)
@@ -298,7 +298,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Bell_Delay and its slider are disabled while Bell_Delay_Flag is 0; the value is kept.
     ''' </summary>
-    Private Sub P1_t18_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
+    Private Sub Bell_Delay_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
         User_Change_Data_Flg = True
 
         If IsNumeric(Bell_Delay.Text) = False Then
@@ -331,7 +331,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Slide24_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
+    Private Sub slide_Bell_Delay_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
         User_Change_Data_Flg = True
         Bell_Delay.ForeColor = Color.Red
         Bell_Delay.Text = Int(slide_Bell_Delay.Value)
@@ -342,7 +342,7 @@ Partial Public Class Form2
     ''' other number, such as 2, is flagged and leaves the switch as it was. The flag handlers use
     ''' no alarm label.
     ''' </summary>
-    Private Sub P1_t03_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Piro_Flag.TextChanged
+    Private Sub Piro_Flag_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Piro_Flag.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Piro_Flag.Text) = False Then
             ErrorProvider1.SetError(Piro_Flag, "Not a numeric value.")
@@ -371,7 +371,7 @@ Partial Public Class Form2
         End Try
     End Sub
 
-    Private Sub P1_t13_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell_Delay_Flag.TextChanged
+    Private Sub Bell_Delay_Flag_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bell_Delay_Flag.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Bell_Delay_Flag.Text) = False Then
             ErrorProvider1.SetError(Bell_Delay_Flag, "Not a numeric value.")
@@ -403,16 +403,16 @@ Partial Public Class Form2
 
     ''' <summary>
     ''' Toggles the Piro option. _i is stored inverted: after the flip, False means on.
-    ''' P1_t03_TextChanged also calls this when a flag value arrives, so User_Change_Data_Flg is set
-    ''' even without a click.
+    ''' Piro_Flag_TextChanged also calls this when a flag value arrives, so User_Change_Data_Flg is
+    ''' set even without a click.
     ''' </summary>
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         User_Change_Data_Flg = True
         _i = Not _i
         If _i = False Then
             PictureBox3.BackgroundImage = My.Resources._on
-            ' Writing the flag runs P1_t03_TextChanged when the text differs. That handler presets
-            ' _i and calls back here, and the preset makes the nested flip land on this same
+            ' Writing the flag runs Piro_Flag_TextChanged when the text differs. That handler
+            ' presets _i and calls back here, and the preset makes the nested flip land on this same
             ' branch, so _i ends as this call left it.
             Piro_Flag.Text = 1
             slide_Piro_Opt.Appearance.BackColor = Color.DodgerBlue '- 背景颜色
@@ -446,8 +446,8 @@ Partial Public Class Form2
         _j = Not _j
         If _j = False Then
             PictureBox4.BackgroundImage = My.Resources._on
-            ' As in PictureBox3_Click, this write can re-enter through P1_t13_TextChanged, and the
-            ' preset there keeps the nested call on this branch.
+            ' As in PictureBox3_Click, this write can re-enter through Bell_Delay_Flag_TextChanged,
+            ' and the preset there keeps the nested call on this branch.
             Bell_Delay_Flag.Text = 1
             slide_Bell_Delay.Appearance.BackColor = Color.DodgerBlue '- 背景颜色
             slide_Bell_Delay.Appearance.BackColor2 = Color.MidnightBlue '- 背景颜色

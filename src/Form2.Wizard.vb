@@ -7,7 +7,7 @@ Partial Public Class Form2
     Friend WithEvents MediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
     Friend WithEvents MediaPlayer0 As AxWMPLib.AxWindowsMediaPlayer
 
-    Public Read_Btn_Click As Boolean
+    Public Read_Btn_Clicked As Boolean
 
     ''' <summary>
     ''' Step counters for main tabs 0 to 4. Each holds the step the next Next click will show; the
@@ -608,9 +608,9 @@ Partial Public Class Form2
         End If
 
     End Sub
-    Private Sub Readl_Btn_Click(sender As System.Object, e As System.EventArgs) Handles Read_Btn.Click
+    Private Sub Read_Btn_Click(sender As System.Object, e As System.EventArgs) Handles Read_Btn.Click
         show_adv_setting_only()
-        Read_Btn_Click = True
+        Read_Btn_Clicked = True
         read_btn_click_for_user_Flg = True
 
     End Sub

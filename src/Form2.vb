@@ -515,7 +515,7 @@ Partial Public Class Form2
     ''' Pro_value stays disabled while the text is non-numeric or outside 30 to 100 inclusive. A
     ''' non-numeric entry makes Int throw, so the colour and slider are left untouched.
     ''' </summary>
-    Private Sub P1_t09_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_Cmd.TextChanged
+    Private Sub Roll_Cmd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_Cmd.TextChanged
         User_Change_Data_Flg = True
 
 
@@ -549,7 +549,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Slide13_ValueChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Cmd.ValueChanged
+    Private Sub slide_Roll_Cmd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Cmd.ValueChanged
         User_Change_Data_Flg = True
 
         Roll_Cmd.ForeColor = Color.Red

@@ -246,7 +246,7 @@ Public Class JobTests
                 f.Main_Group.Tabs(5).Selected = True
                 f.Read_Btn.PerformClick()
                 Assert.True(f.Main_Group.Tabs(6).Visible And f.Main_Group.Tabs(9).Visible)
-                Assert.True(f.Read_Btn_Click)
+                Assert.True(f.Read_Btn_Clicked)
             End Sub)
     End Sub
 

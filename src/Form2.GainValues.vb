@@ -33,9 +33,9 @@ Partial Public Class Form2
         Try
             ' Int truncates toward negative infinity, so "45.7" is checked as 45 and "-0.5" as -1.
             ' Held as Double, so a large entry such as "40000" is flagged too.
-            Dim max_ As Double = Int(Roll_P.Text)
+            Dim number As Double = Int(Roll_P.Text)
             ' Bounds are inclusive: 30 and 100 pass.
-            If max_ < 30 Or max_ > 100 Then
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Roll_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm02.Visible = True
@@ -76,8 +76,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Roll_I.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Roll_I.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Roll_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm03.Visible = True
@@ -109,10 +109,10 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Roll_D.Text)
+            Dim number As Double = Int(Roll_D.Text)
             ' Roll_D, Ele_D, Yaw_D, Yaw_Comp and RPM_Gain accept 0 to 100. The other gains start
             ' at 30.
-            If max_ < 0 Or max_ > 100 Then
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Roll_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm04.Visible = True
@@ -152,9 +152,9 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Roll_EXP_Level.Text)
+            Dim number As Double = Int(Roll_EXP_Level.Text)
             ' Expo level runs from 0 to 5 inclusive.
-            If max_ < 0 Or max_ > 5 Then
+            If number < 0 Or number > 5 Then
                 ErrorProvider1.SetError(Roll_EXP_Level, "Over Range.")
                 Pro_value.Enabled = False
                 alarm05.Visible = True
@@ -201,8 +201,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Ele_Cmd.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Ele_Cmd.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Ele_Cmd, "Over Range.")
                 Pro_value.Enabled = False
                 alarm06.Visible = True
@@ -240,8 +240,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Ele_P.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Ele_P.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Ele_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm07.Visible = True
@@ -275,8 +275,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Ele_I.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Ele_I.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Ele_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm08.Visible = True
@@ -310,8 +310,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Ele_D.Text)
-            If max_ < 0 Or max_ > 100 Then
+            Dim number As Double = Int(Ele_D.Text)
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Ele_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm09.Visible = True
@@ -351,8 +351,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(P1_t02.Text)
-            If max_ < 0 Or max_ > 5 Then
+            Dim number As Double = Int(P1_t02.Text)
+            If number < 0 Or number > 5 Then
                 ErrorProvider1.SetError(P1_t02, "Over Range.")
                 Pro_value.Enabled = False
                 alarm10.Visible = True
@@ -393,8 +393,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Yaw_Cmd.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Yaw_Cmd.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Yaw_Cmd, "Over Range.")
                 Pro_value.Enabled = False
                 alarm11.Visible = True
@@ -427,8 +427,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Yaw_P.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Yaw_P.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Yaw_P, "Over Range.")
                 Pro_value.Enabled = False
                 alarm12.Visible = True
@@ -461,8 +461,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Yaw_I.Text)
-            If max_ < 30 Or max_ > 100 Then
+            Dim number As Double = Int(Yaw_I.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Yaw_I, "Over Range.")
                 Pro_value.Enabled = False
                 alarm13.Visible = True
@@ -496,8 +496,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Yaw_D.Text)
-            If max_ < 0 Or max_ > 100 Then
+            Dim number As Double = Int(Yaw_D.Text)
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Yaw_D, "Over Range.")
                 Pro_value.Enabled = False
                 alarm14.Visible = True
@@ -531,8 +531,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Yaw_Comp.Text)
-            If max_ < 0 Or max_ > 100 Then
+            Dim number As Double = Int(Yaw_Comp.Text)
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Yaw_Comp, "Over Range.")
                 Pro_value.Enabled = False
                 alarm15.Visible = True
@@ -569,8 +569,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(RPM_Gain.Text)
-            If max_ < 0 Or max_ > 100 Then
+            Dim number As Double = Int(RPM_Gain.Text)
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(RPM_Gain, "Over Range.")
 
                 Pro_value.Enabled = False
@@ -630,9 +630,9 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim max_ As Double = Int(Hiller.Text)
+            Dim number As Double = Int(Hiller.Text)
 
-            If max_ < 30 Or max_ > 80 Then
+            If number < 30 Or number > 80 Then
                 ErrorProvider1.SetError(Hiller, "Over Range.")
                 Pro_value.Enabled = False
                 ' The text is reset because the sum check below can leave alarm16 holding the sum

@@ -63,8 +63,8 @@ Partial Public Class Form2
             ' Int rounds down before the range test, so "80.9" counts as 80 and passes, while
             ' "29.9" counts as 29 and fails. Non-numeric text makes this conversion throw, and the
             ' catch ends the handler with the "Not a numeric value." error already shown.
-            Dim a As Double = Int(Bell.Text)
-            If a < 30 Or a > 80 Then
+            Dim number As Double = Int(Bell.Text)
+            If number < 30 Or number > 80 Then
                 ErrorProvider1.SetError(Bell, "Over Range.")
                 Pro_value.Enabled = False
                 ' alarm17 also carries the sum message, so its text is reset here every time. The
@@ -152,8 +152,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Rud_ACC.Text)
-            If a < 0 Or a > 100 Then
+            Dim number As Double = Int(Rud_ACC.Text)
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Rud_ACC, "Over Range.")
                 Pro_value.Enabled = False
                 alarm18.Visible = True
@@ -192,10 +192,10 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Back.Text)
+            Dim number As Double = Int(Back.Text)
 
 
-            If a < 10 Or a > 100 Then
+            If number < 10 Or number > 100 Then
                 ErrorProvider1.SetError(Back, "Over Range.")
                 Pro_value.Enabled = False
                 alarm19.Visible = True
@@ -229,8 +229,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Roll_Ele_Comp.Text)
-            If a < 20 Or a > 100 Then
+            Dim number As Double = Int(Roll_Ele_Comp.Text)
+            If number < 20 Or number > 100 Then
                 ErrorProvider1.SetError(Roll_Ele_Comp, "Over Range.")
                 Pro_value.Enabled = False
                 alarm20.Visible = True
@@ -269,10 +269,10 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Piro_Opt.Text)
+            Dim number As Double = Int(Piro_Opt.Text)
 
 
-            If a < 20 Or a > 100 Then
+            If number < 20 Or number > 100 Then
                 ErrorProvider1.SetError(Piro_Opt, "Over Range.")
                 Pro_value.Enabled = False
                 alarm21.Visible = True
@@ -311,10 +311,10 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Bell_Delay.Text)
+            Dim number As Double = Int(Bell_Delay.Text)
 
 
-            If a < 0 Or a > 100 Then
+            If number < 0 Or number > 100 Then
                 ErrorProvider1.SetError(Bell_Delay, "Over Range.")
                 Pro_value.Enabled = False
                 alarm22.Visible = True
@@ -354,8 +354,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Piro_Flag.Text)
-            If a < 0 Or a > 1 Then
+            Dim number As Double = Int(Piro_Flag.Text)
+            If number < 0 Or number > 1 Then
                 ErrorProvider1.SetError(Piro_Flag, "Over Range.")
                 Pro_value.Enabled = False
             End If
@@ -383,8 +383,8 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim a As Double = Int(Bell_Delay_Flag.Text)
-            If a < 0 Or a > 1 Then
+            Dim number As Double = Int(Bell_Delay_Flag.Text)
+            If number < 0 Or number > 1 Then
                 ErrorProvider1.SetError(Bell_Delay_Flag, "Over Range.")
                 Pro_value.Enabled = False
             End If

@@ -140,7 +140,7 @@ Partial Public Class Form2
     Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseDown
         ' Mono's ComboBox raises MouseDown but never MouseClick, so the list is refreshed on both.
         subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
-        Dim FileCnt As Int16 : FileCnt = 0
+        Dim SepPos As Int16 : SepPos = 0
         Dim i As Integer
         If flg_file_exit = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
@@ -149,8 +149,8 @@ Partial Public Class Form2
                 ' with ".txt" removed. For "C:\x\my.txt",
                 ' InStrRev gives 5 and the length is 11, so Right takes 6 chars, "my.txt", leaving
                 ' "my". Replace is case sensitive, so a ".TXT" file keeps that suffix in its name.
-                FileCnt = InStrRev(saFilePathArray(i), Path.DirectorySeparatorChar)
-                tmpFileName(i) = Replace(Strings.Right(saFilePathArray(i), saFilePathArray(i).Length - FileCnt), ".txt", "")
+                SepPos = InStrRev(saFilePathArray(i), Path.DirectorySeparatorChar)
+                tmpFileName(i) = Replace(Strings.Right(saFilePathArray(i), saFilePathArray(i).Length - SepPos), ".txt", "")
                 Dim flg_repeat As Boolean = False
                 ' Starts at 2 so the fixed entries are never compared. Together with the check
                 ' below, this keeps each name listed once.
@@ -174,15 +174,14 @@ Partial Public Class Form2
         If flg_file_exit = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             Dim b As UInt16
-            FileCnt = 0 : i = 0
             For i = 0 To tmpFileName.GetUpperBound(0)
                 Dim LastNum As Int16
                 LastNum = InStrRev(saFilePathArray(i), Path.DirectorySeparatorChar)
                 tmpFileName(i) = Replace(Strings.Right(saFilePathArray(i), saFilePathArray(i).Length - LastNum), ".txt", "")
             Next i
-            ' r holds the indexes of stale items, at most 101 of them.
-            Dim r(100) As UInt16
-            Dim FileCnt_b As UInt16 = 0
+            ' stale_index holds the indexes of stale items, at most 101 of them.
+            Dim stale_index(100) As UInt16
+            Dim stale_count As UInt16 = 0
             For b = 2 To ComboBox2.Items.Count - 1
                 Dim flg_repeat As Boolean = False
                 For u As Integer = 0 To tmpFileName.GetUpperBound(0)
@@ -191,24 +190,24 @@ Partial Public Class Form2
                     End If
                 Next u
                 If flg_repeat = False Then
-                    r(FileCnt_b) = b
-                    FileCnt_b = FileCnt_b + 1
+                    stale_index(stale_count) = b
+                    stale_count = stale_count + 1
                 End If
             Next
-            If FileCnt_b >= 1 Then
+            If stale_count >= 1 Then
                 ' Items are removed from the highest recorded index down, so the lower indexes
-                ' still in r keep pointing at the same items.
-                For c As Int16 = FileCnt_b - 1 To 0 Step -1
-                    ComboBox2.Items.Remove(ComboBox2.Items.Item(r(c)))
+                ' still in stale_index keep pointing at the same items.
+                For c As Int16 = stale_count - 1 To 0 Step -1
+                    ComboBox2.Items.Remove(ComboBox2.Items.Item(stale_index(c)))
                 Next c
             End If
         Else
             ' With no files in the folder, every user entry from index 2 up is removed. This runs
             ' backwards so RemoveAt indexes stay valid.
-            Dim tt As Int16 = ComboBox2.Items.Count
-            If tt = 2 Then : Exit Sub
+            Dim item_count As Int16 = ComboBox2.Items.Count
+            If item_count = 2 Then : Exit Sub
             Else
-                For d As Int16 = tt - 1 To 2 Step -1
+                For d As Int16 = item_count - 1 To 2 Step -1
                     ComboBox2.Items.RemoveAt(d)
                 Next d
             End If

@@ -157,18 +157,17 @@ Partial Public Class Form2
                 open_string = My.Resources.default_2
             End If
 
-            Dim x As Short = 0
-            Dim reg As UInteger = 0
+            Dim last_cr As Short = 0
 
             '文字列のなかに含まれる文字列を検索する
             '***InStrRev***
             '文字列の中に含まれている文字列が、後ろから数えて何番目の文字かを取得します。
             '見つからなかった場合は0を返します。
 
-            x = InStrRev(open_string, Chr(13))
+            last_cr = InStrRev(open_string, Chr(13))
             ' Cuts the preset after its last carriage return, keeping that return. If the preset
-            ' has no carriage return, x is 0 and the string becomes empty.
-            open_string = Strings.Left(open_string, x)
+            ' has no carriage return, last_cr is 0 and the string becomes empty.
+            open_string = Strings.Left(open_string, last_cr)
             recall_dataSep = open_string.Split(",".ToCharArray())
 
         Catch ex As Exception
@@ -296,11 +295,10 @@ Partial Public Class Form2
         Dim dt As String() = New String(23) {} '再生成
         Try
 
-            Dim fileReader As String() = System.IO.File.ReadAllLines(fname)
+            Dim file_lines As String() = System.IO.File.ReadAllLines(fname)
 
-            Dim j As Int32 = 0
-            For k As UInt16 = j To dt.Length - 1
-                dataSep = fileReader(k).Split(";".ToCharArray())
+            For k As UInt16 = 0 To dt.Length - 1
+                dataSep = file_lines(k).Split(";".ToCharArray())
                 dt(k) = dataSep(0)
             Next
 
@@ -329,14 +327,14 @@ Partial Public Class Form2
             Bell_Delay.Text = CByte(dt(22)).ToString
             ' This last line holds the model type code 0 to 15. Its block of four selects which
             ' size's User profile is switched on.
-            Dim open_flg As Byte = CByte(dt(23))
+            Dim type_code As Byte = CByte(dt(23))
 
             FoneBlack()
 
             ' The profile switches only when the user opened the file directly. Type codes outside
             ' 0 to 15 switch nothing.
             If (User_Click_Openfile_Flg = True) Then
-                Select Case open_flg
+                Select Case type_code
                     Case 0, 1, 2, 3
                         Disable_User_Button()
 
@@ -529,11 +527,9 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim iint As Double = 0
-
             ' Int rounds down, so 55.7 becomes 55.
-            iint = Int(Roll_Cmd.Text)
-            If iint < 30 Or iint > 100 Then
+            Dim number As Double = Int(Roll_Cmd.Text)
+            If number < 30 Or number > 100 Then
                 ErrorProvider1.SetError(Roll_Cmd, "Over Range.")
                 Pro_value.Enabled = False
                 alarm01.Visible = True

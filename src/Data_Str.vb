@@ -31,9 +31,9 @@ Public Structure Data_Str
     End Structure
 
     Public Setting As Setting_Str
-    ''' <summary>The RPM gain, plus 1000 when _k is set.</summary>
+    ''' <summary>The RPM gain, plus 1000 when RPM_off_flg is set.</summary>
     Public RPM_Gain As Single
     ''' <summary>The model type code (User_Heli_Type) that Select_Heli_Type reads back.</summary>
-    Public Garbage_01 As Byte
+    Public Heli_Type As Byte
 
 End Structure

@@ -24,7 +24,7 @@ Partial Class Form2
         Me.Main_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.Line_Tab_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.NO_Balance_Sys_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
-        Me.Mechical_Gruop = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
+        Me.Mechanical_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.Ele_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.Tail_Gyro_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
         Me.Tail_Servo_Group = New Infragistics.Win.UltraWinTabControl.UltraTabControl()
@@ -178,7 +178,7 @@ Partial Class Form2
         CType(Me.Main_Group, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Line_Tab_Group, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NO_Balance_Sys_Group, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Mechical_Gruop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Mechanical_Group, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Ele_Group, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Tail_Gyro_Group, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Tail_Servo_Group, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -268,18 +268,18 @@ Partial Class Form2
         Me.NO_Balance_Sys_Group.Tabs.Add("Step 4")
         Me.NO_Balance_Sys_Group.Tabs.Add("Step 5")
         Me.NO_Balance_Sys_Group.Tabs.Add("Step 6")
-        Me.NO_Balance_Sys_Group.Tabs(1).TabPage.Controls.Add(Me.Mechical_Gruop)
+        Me.NO_Balance_Sys_Group.Tabs(1).TabPage.Controls.Add(Me.Mechanical_Group)
         Me.NO_Balance_Sys_Group.Tabs(2).TabPage.Controls.Add(Me.Ele_Group)
         '
-        'Mechical_Gruop
+        'Mechanical_Group
         '
-        Me.Mechical_Gruop.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.Mechical_Gruop.Name = "Mechical_Gruop"
-        Me.Mechical_Gruop.TabIndex = 5
-        Me.Mechical_Gruop.Tabs.Add("Step 1")
-        Me.Mechical_Gruop.Tabs.Add("Step 2")
-        Me.Mechical_Gruop.Tabs.Add("Step 3")
-        Me.Mechical_Gruop.Tabs.Add("Step 4")
+        Me.Mechanical_Group.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Mechanical_Group.Name = "Mechanical_Group"
+        Me.Mechanical_Group.TabIndex = 5
+        Me.Mechanical_Group.Tabs.Add("Step 1")
+        Me.Mechanical_Group.Tabs.Add("Step 2")
+        Me.Mechanical_Group.Tabs.Add("Step 3")
+        Me.Mechanical_Group.Tabs.Add("Step 4")
         '
         'Ele_Group
         '
@@ -1478,7 +1478,7 @@ Partial Class Form2
         CType(Me.Main_Group, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Line_Tab_Group, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NO_Balance_Sys_Group, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Mechical_Gruop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Mechanical_Group, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Ele_Group, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Tail_Gyro_Group, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Tail_Servo_Group, System.ComponentModel.ISupportInitialize).EndInit()

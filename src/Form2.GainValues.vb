@@ -594,22 +594,22 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Toggles the option. When _k is True, the off image and Main_9_8_1_str are shown. When _k is
-    ''' False, the on image and Main_9_8_0_str are shown.
+    ''' Toggles the option. When RPM_off_flg is True, the off image and Main_9_8_1_str are shown.
+    ''' When RPM_off_flg is False, the on image and Main_9_8_0_str are shown.
     ''' </summary>
     Private Sub PictureBox39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
         User_Change_Data_Flg = True
 
-        If Not _k Then
+        If Not RPM_off_flg Then
             PictureBox39.BackgroundImage = My.Resources.off
             Main_9_8.Text = Main_9_8_1_str
-            ' Flipped after the display update in both branches, so _k always records the state
-            ' now shown.
-            _k = Not _k
+            ' Flipped after the display update in both branches, so RPM_off_flg always records the
+            ' state now shown.
+            RPM_off_flg = Not RPM_off_flg
         Else
             PictureBox39.BackgroundImage = My.Resources._on
             Main_9_8.Text = Main_9_8_0_str
-            _k = Not _k
+            RPM_off_flg = Not RPM_off_flg
         End If
     End Sub
 

@@ -21,7 +21,7 @@ Partial Class Form2
     Friend WithEvents PictureBox36 As System.Windows.Forms.PictureBox
     Friend WithEvents RichTextBox12 As System.Windows.Forms.RichTextBox
     Friend WithEvents Label93 As System.Windows.Forms.Label
-    Friend WithEvents Mechical_Gruop As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents Mechanical_Group As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents UltraTabPageControl10 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents UltraTabSharedControlsPage4 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents UltraTabPageControl25 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl

@@ -360,10 +360,11 @@ Partial Public Class Form2
                 Pro_value.Enabled = False
             End If
             Piro_Flag.ForeColor = Color.Red
-            ' PictureBox3_Click flips _i before acting, so _i is preset to the opposite state. A
-            ' flag of 1 sets True, the flip makes it False, and False is the "on" branch.
-            If Int(Piro_Flag.Text) = 1 Then _i = True : PictureBox3_Click(sender, e)
-            If Int(Piro_Flag.Text) = 0 Then _i = False : PictureBox3_Click(sender, e)
+            ' PictureBox3_Click flips Piro_off_flg before acting, so Piro_off_flg is preset to the
+            ' opposite state. A flag of 1 sets True, the flip makes it False, and False is the "on"
+            ' branch.
+            If Int(Piro_Flag.Text) = 1 Then Piro_off_flg = True : PictureBox3_Click(sender, e)
+            If Int(Piro_Flag.Text) = 0 Then Piro_off_flg = False : PictureBox3_Click(sender, e)
 
         Catch ex As Exception
 
@@ -389,10 +390,10 @@ Partial Public Class Form2
                 Pro_value.Enabled = False
             End If
             Bell_Delay_Flag.ForeColor = Color.Red
-            ' Same inverted preset as for _i: _j set here is flipped by PictureBox4_Click before
-            ' it picks a branch.
-            If Int(Bell_Delay_Flag.Text) = 1 Then _j = True : PictureBox4_Click(sender, e)
-            If Int(Bell_Delay_Flag.Text) = 0 Then _j = False : PictureBox4_Click(sender, e)
+            ' Same opposite preset as for Piro_off_flg: Bell_Delay_off_flg set here is flipped by
+            ' PictureBox4_Click before it picks a branch.
+            If Int(Bell_Delay_Flag.Text) = 1 Then Bell_Delay_off_flg = True : PictureBox4_Click(sender, e)
+            If Int(Bell_Delay_Flag.Text) = 0 Then Bell_Delay_off_flg = False : PictureBox4_Click(sender, e)
 
 
         Catch ex As Exception
@@ -402,18 +403,18 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Toggles the Piro option. _i is stored inverted: after the flip, False means on.
+    ''' Toggles the Piro option and records it in Piro_off_flg: after the flip, False means on.
     ''' Piro_Flag_TextChanged also calls this when a flag value arrives, so User_Change_Data_Flg is
     ''' set even without a click.
     ''' </summary>
     Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         User_Change_Data_Flg = True
-        _i = Not _i
-        If _i = False Then
+        Piro_off_flg = Not Piro_off_flg
+        If Piro_off_flg = False Then
             PictureBox3.BackgroundImage = My.Resources._on
             ' Writing the flag runs Piro_Flag_TextChanged when the text differs. That handler
-            ' presets _i and calls back here, and the preset makes the nested flip land on this same
-            ' branch, so _i ends as this call left it.
+            ' presets Piro_off_flg and calls back here, and the preset makes the nested flip land on
+            ' this same branch, so Piro_off_flg ends as this call left it.
             Piro_Flag.Text = 1
             slide_Piro_Opt.Appearance.BackColor = Color.DodgerBlue '- 背景颜色
             slide_Piro_Opt.Appearance.BackColor2 = Color.MidnightBlue '- 背景颜色
@@ -438,13 +439,13 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' Mirrors PictureBox3_Click for the Bell_Delay option, using _j with the same inverted
-    ''' meaning: after the flip, False means on.
+    ''' Mirrors PictureBox3_Click for the Bell_Delay option, recorded in Bell_Delay_off_flg: after the
+    ''' flip, False means on.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         User_Change_Data_Flg = True
-        _j = Not _j
-        If _j = False Then
+        Bell_Delay_off_flg = Not Bell_Delay_off_flg
+        If Bell_Delay_off_flg = False Then
             PictureBox4.BackgroundImage = My.Resources._on
             ' As in PictureBox3_Click, this write can re-enter through Bell_Delay_Flag_TextChanged,
             ' and the preset there keeps the nested call on this branch.

@@ -7,12 +7,12 @@ Partial Public Class Form2
     Private file_na As String = "C:\My_setting\3GX"
     Public msgbox_num As Integer
     Private saFilePathArray() As String
-    Private flg_file_exit As Boolean
+    Private flg_file_exist As Boolean
     Public User_Heli_Type As Byte
     Public button_back_image As Byte
     Public read_btn_click_for_user_Flg As Boolean
     Public User_Click_flg As Boolean
-    Public qq As Byte
+    Public Line_step As Byte
     Public next_click_Flg As Boolean
 
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
@@ -83,11 +83,11 @@ Partial Public Class Form2
         End If
     End Sub
     ''' <summary>
-    ''' Collects the full paths of the .txt files in FolderPath into tmpStrArray and sets
-    ''' flg_file_exit. The extension check ignores case. GetFiles throws if the folder does not
+    ''' Collects the full paths of the .txt files in FolderPath into FilePathArray and sets
+    ''' flg_file_exist. The extension check ignores case. GetFiles throws if the folder does not
     ''' exist.
     ''' </summary>
-    Private Sub subGetFolderAllImageFileName(ByVal FolderPath As String, ByRef tmpStrArray() As String)
+    Private Sub subGetFolderAllTxtFileName(ByVal FolderPath As String, ByRef FilePathArray() As String)
         '取出所指定資料夾影像檔案路
         Dim FileCnt As Integer
         Dim myDic As New DirectoryInfo(FolderPath)
@@ -97,12 +97,12 @@ Partial Public Class Form2
 
         DicFiles = myDic.GetFiles()
 
-        ' An empty folder leaves tmpStrArray as it was and clears flg_file_exit.
+        ' An empty folder leaves FilePathArray as it was and clears flg_file_exist.
         If DicFiles.Length > 0 Then
 
             ' The array is first sized for every file and then trimmed to the .txt count. For
             ' example, 5 files of which 3 are .txt give a 5-slot array trimmed to 3.
-            ReDim tmpStrArray(DicFiles.GetUpperBound(0))
+            ReDim FilePathArray(DicFiles.GetUpperBound(0))
             For i = 0 To DicFiles.GetUpperBound(0)
                 Dim tmpExtName As String
                 tmpExtName = DicFiles(i).Extension
@@ -110,15 +110,15 @@ Partial Public Class Form2
                     Case ".txt"
                         FileCnt = FileCnt + 1
 
-                        tmpStrArray(FileCnt - 1) = DicFiles(i).FullName
+                        FilePathArray(FileCnt - 1) = DicFiles(i).FullName
                 End Select
             Next i
             ' If the folder has files but none are .txt, FileCnt is 0 and this leaves an empty
-            ' array (upper bound -1), yet flg_file_exit is still set True.
-            ReDim Preserve tmpStrArray(FileCnt - 1)
-            flg_file_exit = True
+            ' array (upper bound -1), yet flg_file_exist is still set True.
+            ReDim Preserve FilePathArray(FileCnt - 1)
+            flg_file_exist = True
         Else
-            flg_file_exit = False
+            flg_file_exist = False
         End If
     End Sub
 
@@ -139,10 +139,10 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseDown
         ' Mono's ComboBox raises MouseDown but never MouseClick, so the list is refreshed on both.
-        subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
+        subGetFolderAllTxtFileName(Me.file_na, Me.saFilePathArray)
         Dim SepPos As Int16 : SepPos = 0
         Dim i As Integer
-        If flg_file_exit = True Then
+        If flg_file_exist = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             For i = 0 To tmpFileName.GetUpperBound(0)
                 ' A name is the text after the last path separator ("\" on Windows, "/" under Mono)
@@ -170,8 +170,8 @@ Partial Public Class Form2
         End If
 
         ' The folder is scanned again, and this second result decides what is removed.
-        subGetFolderAllImageFileName(Me.file_na, Me.saFilePathArray)
-        If flg_file_exit = True Then
+        subGetFolderAllTxtFileName(Me.file_na, Me.saFilePathArray)
+        If flg_file_exist = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             Dim b As UInt16
             For i = 0 To tmpFileName.GetUpperBound(0)
@@ -537,7 +537,7 @@ Partial Public Class Form2
     Private Sub _700_User_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _700_User.Click
         Call show_adv_setting()
         User_Heli_Type = 3
-        Call FoneBlack()
+        Call FontBlack()
         If User_Click_flg = True Then
             _700_User.BackgroundImage = My.Resources.select_p
         Else
@@ -555,7 +555,7 @@ Partial Public Class Form2
     Private Sub _500_User_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _500_User.Click
         Call show_adv_setting()
         User_Heli_Type = 7
-        Call FoneBlack()
+        Call FontBlack()
         If User_Click_flg = True Then
             _500_User.BackgroundImage = My.Resources.select_p
         Else
@@ -572,7 +572,7 @@ Partial Public Class Form2
     Private Sub _450_User_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _450_User.Click
         Call show_adv_setting()
         User_Heli_Type = 11
-        Call FoneBlack()
+        Call FontBlack()
         If User_Click_flg = True Then
             _450_User.BackgroundImage = My.Resources.select_p
         Else
@@ -589,7 +589,7 @@ Partial Public Class Form2
     Private Sub _250_User_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _250_User.Click
         Call show_adv_setting()
         User_Heli_Type = 15
-        Call FoneBlack()
+        Call FontBlack()
         If User_Click_flg = True Then
             _250_User.BackgroundImage = My.Resources.select_p
         Else
@@ -604,21 +604,21 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
-    ''' While next_click_Flg is set, tab changes leave qq untouched.
+    ''' While next_click_Flg is set, tab changes leave Line_step untouched.
     ''' </summary>
     Private Sub Line_Tab_Group_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Line_Tab_Group.SelectedTabChanged
         If next_click_Flg = True Then
             Exit Sub
         End If
-        ' qq is 1-based, so tabs 0 to 3 give 1 to 4. Any other tab keeps the last value.
+        ' Line_step is 1-based, so tabs 0 to 3 give 1 to 4. Any other tab keeps the last value.
         If Line_Tab_Group.Tabs(0).Selected = True Then
-            qq = 1
+            Line_step = 1
         ElseIf Line_Tab_Group.Tabs(1).Selected = True Then
-            qq = 2
+            Line_step = 2
         ElseIf Line_Tab_Group.Tabs(2).Selected = True Then
-            qq = 3
+            Line_step = 3
         ElseIf Line_Tab_Group.Tabs(3).Selected = True Then
-            qq = 4
+            Line_step = 4
         Else
             Exit Sub
         End If

@@ -27,10 +27,10 @@ Partial Class Form2
     Friend WithEvents Version_on_strip As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripLabel7 As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents Conntect_Status As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Connect_Status As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Open_file As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Save_fil As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Save_file As System.Windows.Forms.ToolStripButton
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox

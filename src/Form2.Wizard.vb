@@ -11,12 +11,13 @@ Partial Public Class Form2
 
     ''' <summary>
     ''' Step counters for main tabs 0 to 4. Each holds the step the next Next click will show; the
-    ''' page on screen is one step lower. For example, after Line_Tab_Group tab 2 is shown, qq is 3.
+    ''' page on screen is one step lower. For example, after Line_Tab_Group tab 2 is shown,
+    ''' Line_step is 3.
     ''' </summary>
-    Public pp As Byte
-    Public xx As Byte
-    Public yy As Byte
-    Public zz As Byte
+    Public Intro_step As Byte
+    Public NoBalance_step As Byte
+    Public TailGyro_step As Byte
+    Public SetSpeed_step As Byte
 
     Public Stop_Mouse_Click As Boolean
 
@@ -31,19 +32,19 @@ Partial Public Class Form2
         Stop_Mouse_Click = True
 
         If (Main_Group.Tabs(0).Selected = True) Then
-            Select Case pp
+            Select Case Intro_step
                 Case 0
 
                     Main_Group.Tabs(0).Selected = True
-                    pp = pp + 1
+                    Intro_step = Intro_step + 1
 
                 Case 1
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(0).Selected = True
-                    ' qq is set after Main_Group.Tabs(1) is selected, so the block below starts
-                    ' from step 0 and shows Line_Tab_Group tab 0 in this same click.
-                    qq = 0
+                    ' Line_step is set after Main_Group.Tabs(1) is selected, so the block below
+                    ' starts from step 0 and shows Line_Tab_Group tab 0 in this same click.
+                    Line_step = 0
 
                 Case Else
 
@@ -52,46 +53,46 @@ Partial Public Class Form2
         '---------------------------------------------------------------------------------------------------
         If (Main_Group.Tabs(1).Selected = True) Then
 
-            Select Case qq
+            Select Case Line_step
                 Case 0
                     next_click_Flg = True
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(0).Selected = True
-                    qq = qq + 1
+                    Line_step = Line_step + 1
                 Case 1
                     next_click_Flg = True
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(1).Selected = True
                     next_click_Flg = True
-                    qq = qq + 1
+                    Line_step = Line_step + 1
                 Case 2
                     next_click_Flg = True
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(2).Selected = True
-                    qq = qq + 1
+                    Line_step = Line_step + 1
                 Case 3
                     next_click_Flg = True
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(3).Selected = True
-                    qq = qq + 1
+                    Line_step = Line_step + 1
                 Case 4
                     next_click_Flg = True
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(4).Selected = True
-                    qq = qq + 1
+                    Line_step = Line_step + 1
                 Case 5, 6
                     next_click_Flg = True
 
-                    ' xx is set after the selection so it replaces the 1 written by
+                    ' NoBalance_step is set after the selection so it replaces the 1 written by
                     ' Main_Group_SelectedTabChanged. The Main_Group.Tabs(2) block below then runs
-                    ' with xx at 0 in this same click, shows NO_Balance_Sys_Group tab 0 and leaves
-                    ' xx at 1.
-                    Main_Group.Tabs(2).Selected = True : xx = 0
+                    ' with NoBalance_step at 0 in this same click, shows NO_Balance_Sys_Group tab 0
+                    ' and leaves NoBalance_step at 1.
+                    Main_Group.Tabs(2).Selected = True : NoBalance_step = 0
                 Case Else
 
             End Select
@@ -103,47 +104,47 @@ Partial Public Class Form2
         End If
         '------------------------------------------------
         If (Main_Group.Tabs(2).Selected = True) Then
-            Select Case xx
+            Select Case NoBalance_step
                 Case 0
                     NO_Balance_Sys_Group.Tabs(0).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 1
                     NO_Balance_Sys_Group.Tabs(1).Selected = True
-                    ' Each Mechical_Gruop page is reached through NO_Balance_Sys_Group tab 1, and
+                    ' Each Mechanical_Group page is reached through NO_Balance_Sys_Group tab 1, and
                     ' each Ele_Group page through tab 2, so both the outer and the inner tab are
                     ' set.
-                    Mechical_Gruop.Tabs(0).Selected = True
-                    xx = xx + 1
+                    Mechanical_Group.Tabs(0).Selected = True
+                    NoBalance_step = NoBalance_step + 1
                 Case 2
-                    Mechical_Gruop.Tabs(1).Selected = True
-                    xx = xx + 1
+                    Mechanical_Group.Tabs(1).Selected = True
+                    NoBalance_step = NoBalance_step + 1
                 Case 3
-                    Mechical_Gruop.Tabs(2).Selected = True
-                    xx = xx + 1
+                    Mechanical_Group.Tabs(2).Selected = True
+                    NoBalance_step = NoBalance_step + 1
                 Case 4
                     NO_Balance_Sys_Group.Tabs(1).Selected = True
-                    Mechical_Gruop.Tabs(3).Selected = True
-                    xx = xx + 1
+                    Mechanical_Group.Tabs(3).Selected = True
+                    NoBalance_step = NoBalance_step + 1
                 Case 5
                     NO_Balance_Sys_Group.Tabs(2).Selected = True
                     Ele_Group.Tabs(0).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 6
                     NO_Balance_Sys_Group.Tabs(2).Selected = True
                     Ele_Group.Tabs(1).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 7
                     NO_Balance_Sys_Group.Tabs(3).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 8
                     NO_Balance_Sys_Group.Tabs(4).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 9
                     NO_Balance_Sys_Group.Tabs(5).Selected = True
-                    xx = xx + 1
+                    NoBalance_step = NoBalance_step + 1
                 Case 10
                     Main_Group.Tabs(3).Selected = True
-                    yy = 0
+                    TailGyro_step = 0
 
                 Case Else
 
@@ -152,41 +153,41 @@ Partial Public Class Form2
         End If
         '------------------------------------------------------------
         If (Main_Group.Tabs(3).Selected = True) Then
-            Select Case yy
+            Select Case TailGyro_step
                 Case 0
                     Tail_Gyro_Group.Tabs(0).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 1
                     Tail_Gyro_Group.Tabs(1).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 2
                     Tail_Gyro_Group.Tabs(2).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 3
                     Tail_Gyro_Group.Tabs(3).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 4
                     Tail_Gyro_Group.Tabs(4).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 5
                     Tail_Gyro_Group.Tabs(5).Selected = True
                     ' Tail_Servo_Group pages sit under Tail_Gyro_Group tab 5, so steps 5 and 6
                     ' select both tabs.
                     Tail_Servo_Group.Tabs(0).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 6
                     Tail_Gyro_Group.Tabs(5).Selected = True
                     Tail_Servo_Group.Tabs(1).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 7
                     Tail_Gyro_Group.Tabs(6).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 8
                     Tail_Gyro_Group.Tabs(7).Selected = True
-                    yy = yy + 1
+                    TailGyro_step = TailGyro_step + 1
                 Case 9
                     Main_Group.Tabs(4).Selected = True
-                    zz = 0
+                    SetSpeed_step = 0
                 Case Else
 
             End Select
@@ -194,18 +195,18 @@ Partial Public Class Form2
         End If
         '--------------------------------------------------------------------
         If (Main_Group.Tabs(4).Selected = True) Then
-            Select Case zz
+            Select Case SetSpeed_step
                 Case 0
                     Set_Speed_Group.Tabs(0).Selected = True
-                    zz = zz + 1
+                    SetSpeed_step = SetSpeed_step + 1
 
                 Case 1
                     Set_Speed_Group.Tabs(1).Selected = True
-                    zz = zz + 1
+                    SetSpeed_step = SetSpeed_step + 1
 
                 Case 2
                     Set_Speed_Group.Tabs(2).Selected = True
-                    zz = zz + 1
+                    SetSpeed_step = SetSpeed_step + 1
                 Case 3
                     ' This is the last Next step. Tab 5 has no counter, and from there on Apply
                     ' and Read replace Next and Back.
@@ -220,8 +221,8 @@ Partial Public Class Form2
     End Sub
     ''' <summary>
     ''' Back moves a counter two steps back and replays Next, which shows the previous page and
-    ''' advances the counter by one. For example, on Line_Tab_Group tab 2 qq is 3. Subtracting 2
-    ''' gives 1, so Next shows tab 1 and leaves qq at 2.
+    ''' advances the counter by one. For example, on Line_Tab_Group tab 2 Line_step is 3.
+    ''' Subtracting 2 gives 1, so Next shows tab 1 and leaves Line_step at 2.
     ''' </summary>
     Private Sub Back_Btn_Click(sender As System.Object, e As System.EventArgs) Handles Back_Btn.Click
 
@@ -229,9 +230,9 @@ Partial Public Class Form2
             Try
                 ' A negative result does not fit in a Byte and throws, so the catch falls back to
                 ' step 0.
-                qq = qq - 2
+                Line_step = Line_step - 2
             Catch ex As Exception
-                qq = 0
+                Line_step = 0
 
             End Try
             Conti_Btn_Click(sender, e)
@@ -247,9 +248,9 @@ Partial Public Class Form2
 
         If Main_Group.ActiveTab.Index = 2 And NO_Balance_Sys_Group.ActiveTab.Index > 0 Then
             Try
-                xx = xx - 2
+                NoBalance_step = NoBalance_step - 2
             Catch ex As Exception
-                xx = 0
+                NoBalance_step = 0
             End Try
             Conti_Btn_Click(sender, e)
             Exit Sub
@@ -258,10 +259,10 @@ Partial Public Class Form2
         If Main_Group.ActiveTab.Index = 2 And NO_Balance_Sys_Group.ActiveTab.Index = 0 Then
 
             ' The counter is assigned after the main tab is selected, because
-            ' Main_Group_SelectedTabChanged sets it to 1 for that tab. With qq at 4, the replayed
-            ' Next shows Line_Tab_Group tab 4, the last Line page.
+            ' Main_Group_SelectedTabChanged sets it to 1 for that tab. With Line_step at 4, the
+            ' replayed Next shows Line_Tab_Group tab 4, the last Line page.
             Main_Group.Tabs(1).Selected = True
-            qq = 4
+            Line_step = 4
 
             Conti_Btn_Click(sender, e)
             Exit Sub
@@ -269,36 +270,36 @@ Partial Public Class Form2
         '------
         If Main_Group.ActiveTab.Index = 3 And Tail_Gyro_Group.ActiveTab.Index > 0 Then
             Try
-                yy = yy - 2
+                TailGyro_step = TailGyro_step - 2
             Catch ex As Exception
-                yy = 0
+                TailGyro_step = 0
             End Try
             Conti_Btn_Click(sender, e)
             Exit Sub
         End If
         If Main_Group.ActiveTab.Index = 3 And Tail_Gyro_Group.ActiveTab.Index = 0 Then
             Main_Group.Tabs(2).Selected = True
-            ' With xx at 9, the replayed Next shows NO_Balance_Sys_Group tab 5, the last page of
-            ' that section.
-            xx = 9
+            ' With NoBalance_step at 9, the replayed Next shows NO_Balance_Sys_Group tab 5, the last
+            ' page of that section.
+            NoBalance_step = 9
             Conti_Btn_Click(sender, e)
             Exit Sub
         End If
         '-----------------------------------------
         If Main_Group.ActiveTab.Index = 4 And Set_Speed_Group.ActiveTab.Index > 0 Then
             Try
-                zz = zz - 2
+                SetSpeed_step = SetSpeed_step - 2
             Catch ex As Exception
-                zz = 0
+                SetSpeed_step = 0
             End Try
             Conti_Btn_Click(sender, e)
             Exit Sub
         End If
         If Main_Group.ActiveTab.Index = 4 And Set_Speed_Group.ActiveTab.Index = 0 Then
             Main_Group.Tabs(3).Selected = True
-            ' With yy at 8, the replayed Next shows Tail_Gyro_Group tab 7, the last page of that
-            ' section.
-            yy = 8
+            ' With TailGyro_step at 8, the replayed Next shows Tail_Gyro_Group tab 7, the last page
+            ' of that section.
+            TailGyro_step = 8
             Conti_Btn_Click(sender, e)
             Exit Sub
         End If
@@ -319,7 +320,7 @@ Partial Public Class Form2
             Back_Btn.BackgroundImage = My.Resources.back_g
             Back_Btn.Enabled = False
             MediaPlayer0.Ctlcontrols.play()
-            pp = 1
+            Intro_step = 1
         Else
             Back_Btn.BackgroundImage = My.Resources.back_b
             Back_Btn.Enabled = True
@@ -327,16 +328,16 @@ Partial Public Class Form2
         End If
 
         If Main_Group.ActiveTab.Index = 1 Then
-            qq = 1
+            Line_step = 1
         End If
         If Main_Group.ActiveTab.Index = 2 Then
-            xx = 1
+            NoBalance_step = 1
         End If
         If Main_Group.ActiveTab.Index = 3 Then
-            yy = 1
+            TailGyro_step = 1
         End If
         If Main_Group.ActiveTab.Index = 4 Then
-            zz = 1
+            SetSpeed_step = 1
         End If
 
         If Main_Group.ActiveTab.Index = 5 Then
@@ -426,30 +427,30 @@ Partial Public Class Form2
 
     End Sub
     ''' <summary>
-    ''' Mechical_Gruop, Ele_Group, Tail_Gyro_Group, Tail_Servo_Group and Set_Speed_Group below use
+    ''' Mechanical_Group, Ele_Group, Tail_Gyro_Group, Tail_Servo_Group and Set_Speed_Group below use
     ''' the same capture-and-revert scheme as NO_Balance_Sys_Group, each with its own index pair and
     ''' flag.
     ''' </summary>
     Public Mec_act_index_1 As Byte
     Public Mec_act_index_2 As Byte
     Public Mec_differ_index_flg As Boolean
-    Private Sub Mechical_Gruop_ActiveTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.ActiveTabChangedEventArgs) Handles Mechical_Gruop.ActiveTabChanged
+    Private Sub Mechanical_Group_ActiveTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.ActiveTabChangedEventArgs) Handles Mechanical_Group.ActiveTabChanged
         Try
-            Mec_act_index_2 = Mechical_Gruop.ActiveTab.Index
+            Mec_act_index_2 = Mechanical_Group.ActiveTab.Index
         Catch ex As Exception
 
         End Try
 
     End Sub
-    Private Sub Mechical_Gruop_ActiveTabChanging(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.ActiveTabChangingEventArgs) Handles Mechical_Gruop.ActiveTabChanging
+    Private Sub Mechanical_Group_ActiveTabChanging(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.ActiveTabChangingEventArgs) Handles Mechanical_Group.ActiveTabChanging
         Try
-            Mec_act_index_1 = Mechical_Gruop.ActiveTab.Index
+            Mec_act_index_1 = Mechanical_Group.ActiveTab.Index
         Catch ex As Exception
 
         End Try
 
     End Sub
-    Private Sub Mechical_Gruop_SelectedTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Mechical_Gruop.SelectedTabChanged
+    Private Sub Mechanical_Group_SelectedTabChanged(sender As System.Object, e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Mechanical_Group.SelectedTabChanged
 
         If Stop_Mouse_Click = False Then
 
@@ -459,7 +460,7 @@ Partial Public Class Form2
                     Mec_differ_index_flg = False
                 Else
                     Mec_differ_index_flg = True
-                    Mechical_Gruop.Tabs(Mec_act_index_1).Selected = True
+                    Mechanical_Group.Tabs(Mec_act_index_1).Selected = True
                 End If
 
             End If

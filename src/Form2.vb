@@ -9,9 +9,9 @@ Partial Public Class Form2
 
     Public User_Change_Data_Flg As Boolean
     ' The Piro, Bell delay and RPM switch states, set by PictureBox3, PictureBox4 and PictureBox39.
-    Public _i As Boolean
-    Public _j As Boolean
-    Public _k As Boolean
+    Public Piro_off_flg As Boolean
+    Public Bell_Delay_off_flg As Boolean
+    Public RPM_off_flg As Boolean
     Public recall_dataSep As String()
     Public Heli_Type As Byte
     Public factory_flg As Boolean
@@ -46,11 +46,10 @@ Partial Public Class Form2
             _Data_Str.Setting.index20 = CInt(Yaw_Comp.Text)
             _Data_Str.Setting.index21 = CInt(Piro_Opt.Text)
             _Data_Str.Setting.index22 = CInt(Bell_Delay.Text)
-            ' When _k is True the gain is stored offset by 1000, so a field value of 25 becomes
-            ' 1025. Otherwise the text is stored as typed, through implicit conversion.
-            If _k = True Then _Data_Str.RPM_Gain = CSng(RPM_Gain.Text) + 1000 Else _Data_Str.RPM_Gain = RPM_Gain.Text
-            ' Garbage_01 carries the model type code that Select_Heli_Type reads back.
-            _Data_Str.Garbage_01 = User_Heli_Type
+            ' When RPM_off_flg is True the gain is stored offset by 1000, so a field value of 25
+            ' becomes 1025. Otherwise the text is stored as typed, through implicit conversion.
+            If RPM_off_flg = True Then _Data_Str.RPM_Gain = CSng(RPM_Gain.Text) + 1000 Else _Data_Str.RPM_Gain = RPM_Gain.Text
+            _Data_Str.Heli_Type = User_Heli_Type
 
         Catch ex As Exception
             ' A bad field stops collection there. Fields before it keep their new values and later
@@ -62,7 +61,7 @@ Partial Public Class Form2
 
     Public Sub Select_Heli_Type()
 
-        Heli_Type = _Data_Str.Garbage_01
+        Heli_Type = _Data_Str.Heli_Type
 
         ' Codes run 0 to 15 in blocks of four per model size: 700, 500~600, 450, then 250. Within
         ' each block the order is Expert, Normal, Beginner, User. Any other value leaves the
@@ -203,7 +202,7 @@ Partial Public Class Form2
         Bell_Delay.Text = CByte(recall_dataSep(24)).ToString
         ' Filling the fields fires their change handlers, which mark them red. Resetting to black
         ' afterwards shows the screen as matching the preset.
-        FoneBlack()
+        FontBlack()
 
         slide_Roll_Cmd.Value = Roll_Cmd.Text
         slide_Roll_P.Value = Roll_P.Text
@@ -329,7 +328,7 @@ Partial Public Class Form2
             ' size's User profile is switched on.
             Dim type_code As Byte = CByte(dt(23))
 
-            FoneBlack()
+            FontBlack()
 
             ' The profile switches only when the user opened the file directly. Type codes outside
             ' 0 to 15 switch nothing.
@@ -352,9 +351,9 @@ Partial Public Class Form2
                         ' This toggles rather than sets, so each profile switch flips the flag
                         ' again.
                         User_Click_flg = Not User_Click_flg
-                        FoneBlack()
+                        FontBlack()
                         ' 3 is the User code for this size in Select_Heli_Type. Collect_User_Data
-                        ' stores it into Garbage_01.
+                        ' stores it into _Data_Str.Heli_Type.
                         User_Heli_Type = 3
 
                     Case 4, 5, 6, 7
@@ -375,7 +374,7 @@ Partial Public Class Form2
                         Main_Group.Tabs.Item(8).Visible = True
                         Main_Group.Tabs.Item(9).Visible = True
                         User_Click_flg = Not User_Click_flg
-                        FoneBlack()
+                        FontBlack()
                         User_Heli_Type = 7
 
                     Case 8, 9, 10, 11
@@ -396,7 +395,7 @@ Partial Public Class Form2
                         Main_Group.Tabs.Item(8).Visible = True
                         Main_Group.Tabs.Item(9).Visible = True
                         User_Click_flg = Not User_Click_flg
-                        FoneBlack()
+                        FontBlack()
                         User_Heli_Type = 11
                     Case 12, 13, 14, 15  ' "TREX-250 User"
                         Disable_User_Button()
@@ -415,7 +414,7 @@ Partial Public Class Form2
                         Main_Group.Tabs.Item(8).Visible = True
                         Main_Group.Tabs.Item(9).Visible = True
                         User_Click_flg = Not User_Click_flg
-                        FoneBlack()
+                        FontBlack()
                         User_Heli_Type = 15
 
                 End Select
@@ -435,7 +434,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Black marks a field as matching loaded or sent data, and red marks a user edit.
     ''' </summary>
-    Public Sub FoneBlack()
+    Public Sub FontBlack()
         Roll_Cmd.ForeColor = Color.Black
         Roll_P.ForeColor = Color.Black
         Roll_I.ForeColor = Color.Black

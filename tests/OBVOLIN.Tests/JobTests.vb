@@ -64,7 +64,7 @@ Public Class JobTests
                 f.Main_Group.Tabs(1).Selected = True
                 CType(f.Line_Tab_Group, TabControl).SelectedIndex = 2
                 Assert.Equal(2, f.Line_Tab_Group.ActiveTab.Index)
-                Assert.Equal(3, f.qq)
+                Assert.Equal(3, f.Line_step)
             End Sub)
     End Sub
 
@@ -167,10 +167,10 @@ Public Class JobTests
                 Assert.Equal(Color.DodgerBlue, f.slide_Bell_Delay.Appearance.BackColor)
 
                 Raise(f.PictureBox39, "OnClick", EventArgs.Empty)
-                Assert.True(f._k)
+                Assert.True(f.RPM_off_flg)
                 Assert.Equal(f.Main_9_8_1_str, f.Main_9_8.Text)
                 Raise(f.PictureBox39, "OnClick", EventArgs.Empty)
-                Assert.False(f._k)
+                Assert.False(f.RPM_off_flg)
                 Assert.Equal(f.Main_9_8_0_str, f.Main_9_8.Text)
             End Sub)
     End Sub
@@ -327,10 +327,10 @@ Public Class JobTests
 
                 f.Roll_P.Text = "50"
                 Assert.False(f.color_check())
-                f.FoneBlack()
+                f.FontBlack()
                 Assert.True(f.color_check())
 
-                f._Data_Str.Garbage_01 = 9
+                f._Data_Str.Heli_Type = 9
                 f.Select_Heli_Type()
                 Assert.Equal("TREX-450 Normal", f.ToolStrip_Type.Text)
 

@@ -140,16 +140,16 @@ Public Class RuleTests
     <Theory>
     <InlineData(False, 25.0F)>
     <InlineData(True, 1025.0F)>
-    Public Sub The_rpm_gain_is_stored_plus_1000_when_k_is_set(k As Boolean, stored As Single)
+    Public Sub The_rpm_gain_is_stored_plus_1000_when_the_rpm_switch_is_off(switchedOff As Boolean, stored As Single)
         WithForm(
             Sub(f)
                 f.Main_Group.Tabs(5).Selected = True
                 f._450_Pro.PerformClick()
                 f.RPM_Gain.Text = "25"
-                f._k = k
+                f.RPM_off_flg = switchedOff
                 Assert.Null(MessageOf(Sub() f.Collect_User_Data()))
                 Assert.Equal(stored, f._Data_Str.RPM_Gain)
-                Assert.Equal(8, f._Data_Str.Garbage_01)
+                Assert.Equal(8, f._Data_Str.Heli_Type)
             End Sub)
     End Sub
 
@@ -217,7 +217,7 @@ Public Class RuleTests
     End Sub
 
     <Theory>
-    <InlineData("Mechical_Gruop", 2, "NO_Balance_Sys_Group", 1)>
+    <InlineData("Mechanical_Group", 2, "NO_Balance_Sys_Group", 1)>
     <InlineData("Ele_Group", 2, "NO_Balance_Sys_Group", 2)>
     <InlineData("Tail_Gyro_Group", 3, Nothing, 0)>
     <InlineData("Tail_Servo_Group", 3, "Tail_Gyro_Group", 5)>
@@ -242,10 +242,10 @@ Public Class RuleTests
             Sub(f)
                 Assert.Equal("42", f.data_to_percent(False, 200, 100, 42))
                 Assert.Equal(42, f.Percent_to_data(False, 200, 100, 42))
-                f._Data_Str.Garbage_01 = 3
+                f._Data_Str.Heli_Type = 3
                 f.Select_Heli_Type()
                 Assert.Equal("TREX-700 User", f.ToolStrip_Type.Text)
-                f._Data_Str.Garbage_01 = 16
+                f._Data_Str.Heli_Type = 16
                 f.Select_Heli_Type()
                 Assert.Equal("TREX-700 User", f.ToolStrip_Type.Text)
             End Sub)

@@ -1,7 +1,3 @@
-Imports System.IO.Ports
-Imports System.Math
-
-
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-Imports System.Drawing.Printing
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 

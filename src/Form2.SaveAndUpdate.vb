@@ -1,18 +1,3 @@
-Imports Infragistics.Win.UltraWinTabControl
-Imports System
-Imports System.IO
-Imports System.IO.File
-Imports System.Windows.Forms
-
-
-Imports System.IO.Stream
-Imports System.IO.Ports
-Imports System.Object
-Imports System.String
-Imports System.Char
-Imports System.Convert
-Imports System.Array
-
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 

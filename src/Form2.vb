@@ -1,9 +1,3 @@
-Imports System.Math
-Imports System.Timers
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.runtime.InteropServices
-Imports Infragistics.Win.UltraWinEditors
-Imports System.IO
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 

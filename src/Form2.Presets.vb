@@ -87,7 +87,6 @@ Partial Public Class Form2
     ''' exist.
     ''' </summary>
     Private Sub subGetFolderAllTxtFileName(ByVal FolderPath As String, ByRef FilePathArray() As String)
-        '取出所指定資料夾影像檔案路
         Dim FileCnt As Integer
         Dim myDic As New DirectoryInfo(FolderPath)
 

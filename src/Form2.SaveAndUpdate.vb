@@ -3,10 +3,7 @@ Partial Public Class Form2
 
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
 
-#Region " Tooy "
-    '' File Info
-    Dim getInfo As System.IO.FileInfo
-
+#Region " Save and update "
     Public _Data_Str As Data_Str
    
     ''' <summary>
@@ -18,7 +15,6 @@ Partial Public Class Form2
 
         ' Upper bound 23 gives 24 slots, indices 0 to 23.
         Dim Str_Data(23) As String
-        Dim FileName_tmp As String
         Dim Buffer_tmp As String
 
         Try
@@ -56,7 +52,6 @@ Partial Public Class Form2
             PCsave_io.RestoreDirectory = True
             PCsave_io.ShowDialog()
 
-            FileName_tmp = PCsave_io.FileName
             ' Every value, including the last, ends with ";" and CRLF.
             Buffer_tmp = Str_Data(0) & ";" & vbCrLf & _
                          Str_Data(1) & ";" & vbCrLf & _
@@ -86,9 +81,7 @@ Partial Public Class Form2
             ' A cancelled dialog leaves FileName empty, so nothing is written and the text built
             ' above is discarded.
             If PCsave_io.FileName <> "" Then
-                System.IO.File.WriteAllText(FileName_tmp, Buffer_tmp)
-            Else
-
+                System.IO.File.WriteAllText(PCsave_io.FileName, Buffer_tmp)
             End If
 
         Catch ex As Exception
@@ -98,8 +91,6 @@ Partial Public Class Form2
     End Sub
 
     Private Sub Update_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Update_Btn.Click
-        '' File Info
-        getInfo = My.Computer.FileSystem.GetFileInfo("3GX.exe")
         ' The serial port is closed before the update program starts. Close is only called when
         ' the port exists and is open.
         If (RS232 IsNot Nothing AndAlso RS232.IsOpen) Then

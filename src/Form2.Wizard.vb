@@ -65,7 +65,6 @@ Partial Public Class Form2
 
                     Main_Group.Tabs(1).Selected = True
                     Line_Tab_Group.Tabs(1).Selected = True
-                    next_click_Flg = True
                     Line_step = Line_step + 1
                 Case 2
                     next_click_Flg = True

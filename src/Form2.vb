@@ -250,8 +250,7 @@ Partial Public Class Form2
     Public Function Percent_to_data(ByVal flg As Boolean, ByVal upper As Single, ByVal lower As Single, ByVal per As UInt16)
 
         If flg = True Then
-            Dim ret_v As Single = upper - (upper - lower) * (100 - per) / 100
-            Return ret_v
+            Return upper - (upper - lower) * (100 - per) / 100
         Else
             Return per
         End If
@@ -267,9 +266,6 @@ Partial Public Class Form2
             OpenFileDialog1.InitialDirectory = "C:\My_setting\3GX"
 
             If flg_from_combobox = False Then
-
-                OpenFileDialog1.Reset()
-                OpenFileDialog1.InitialDirectory = "C:\My_setting\3GX"
 
                 OpenFileDialog1.FileName = ""
                 OpenFileDialog1.Filter = "txt檔(*.txt)|*.txt"

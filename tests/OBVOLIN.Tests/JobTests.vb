@@ -3,7 +3,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports OBVOLIN
 
-''' <summary>One test for each job in shared/JOBS.md, through Form2 as the program shows it.</summary>
+''' <summary>One test for each job of the program, through Form2 as the program shows it.</summary>
 Public Class JobTests
 
     Private Shared ReadOnly Presets As String = Path.Combine("C:", "My_setting", "3GX", "ALIGN_sys")
@@ -14,7 +14,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub Job01_start_opens_Form2_on_the_first_tab()
+    Public Sub Start_opens_Form2_on_the_first_tab()
         OnWindowThread(
             Sub()
                 Dim app As New Global.OBVOLIN.My.MyApplication()
@@ -33,7 +33,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_next_walks_into_line_and_no_balance_and_back_crosses_back()
+    Public Sub Next_walks_into_line_and_no_balance_and_back_crosses_back()
         WithForm(
             Sub(f)
                 f.Conti_Btn.PerformClick()
@@ -53,7 +53,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_header_click_on_a_guarded_tab_is_undone_and_a_line_tab_records_its_step()
+    Public Sub Header_click_on_a_guarded_tab_is_undone_and_a_line_tab_records_its_step()
         WithForm(
             Sub(f)
                 f.Main_Group.Tabs(2).Selected = True
@@ -69,7 +69,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_buttons_and_videos_follow_the_main_tab()
+    Public Sub Buttons_and_videos_follow_the_main_tab()
         WithForm(
             Sub(f)
                 f.Main_Group.Tabs(5).Selected = True
@@ -86,7 +86,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_typed_values_are_checked()
+    Public Sub Typed_values_are_checked()
         WithForm(
             Sub(f)
                 f.show_adv_setting_only()
@@ -111,7 +111,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_a_moved_slider_fills_its_box_and_the_expo_twins_mirror()
+    Public Sub A_moved_slider_fills_its_box_and_the_expo_twins_mirror()
         WithForm(
             Sub(f)
                 f.slide_Roll_P.Value = 70
@@ -129,7 +129,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_a_hiller_and_bell_sum_out_of_bounds_is_flagged()
+    Public Sub A_hiller_and_bell_sum_out_of_bounds_is_flagged()
         WithForm(
             Sub(f)
                 f.show_adv_setting_only()
@@ -148,7 +148,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_option_switches_turn_their_values_off_and_on()
+    Public Sub Option_switches_turn_their_values_off_and_on()
         WithForm(
             Sub(f)
                 Raise(f.PictureBox3, "OnClick", EventArgs.Empty)
@@ -176,7 +176,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_an_opened_setting_file_fills_the_fields_and_picks_its_user_profile()
+    Public Sub An_opened_setting_file_fills_the_fields_and_picks_its_user_profile()
         Dim dir As String = TempFolder()
         Dim file As String = Path.Combine(dir, "mine.txt")
         Dim values = PresetValues("450_Nor.txt")
@@ -196,7 +196,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_save_writes_the_fields_as_24_lines()
+    Public Sub Save_writes_the_fields_as_24_lines()
         Dim dir As String = TempFolder()
         Dim file As String = Path.Combine(dir, "saved.txt")
         WithForm(
@@ -211,7 +211,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job11_a_preset_button_loads_its_preset()
+    Public Sub A_preset_button_loads_its_preset()
         Dim values = PresetValues("250_Nor.txt")
         WithForm(
             Sub(f)
@@ -227,7 +227,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_a_user_button_shows_and_hides_the_advanced_tabs()
+    Public Sub A_user_button_shows_and_hides_the_advanced_tabs()
         WithForm(
             Sub(f)
                 f.Main_Group.Tabs(5).Selected = True
@@ -240,7 +240,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_read_shows_the_advanced_tabs()
+    Public Sub Read_shows_the_advanced_tabs()
         WithForm(
             Sub(f)
                 f.Main_Group.Tabs(5).Selected = True
@@ -251,7 +251,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_recall_answered_yes_fills_the_fields_in_black()
+    Public Sub Recall_answered_yes_fills_the_fields_in_black()
         WithForm(
             Sub(f)
                 f.show_adv_setting_only()
@@ -270,7 +270,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job15_clicking_combobox2_lists_the_setting_files()
+    Public Sub Clicking_combobox2_lists_the_setting_files()
         Dim dir As String = TempFolder()
         IO.File.WriteAllText(Path.Combine(dir, "heli.txt"), "")
         WithForm(
@@ -288,7 +288,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job16_a_chosen_language_opens_the_dialog()
+    Public Sub A_chosen_language_opens_the_dialog()
         WithForm(
             Sub(f)
                 Assert.NotNull(Confirm(Sub() f.ComboBox1.SelectedItem = "Japanese", True))
@@ -297,7 +297,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job17_update_starts_the_chosen_program_and_closes_the_window()
+    Public Sub Update_starts_the_chosen_program_and_closes_the_window()
         Dim dir As String = TempFolder()
         Dim program As String = Path.Combine(dir, "update.sh")
         Dim mark As String = Path.Combine(dir, "ran")
@@ -319,7 +319,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job18_the_public_calls()
+    Public Sub The_public_calls()
         WithForm(
             Sub(f)
                 Assert.Equal("50", f.data_to_percent(True, 200, 100, 150))

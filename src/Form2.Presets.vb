@@ -3,7 +3,7 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
     Public fname As String
-    Private file_na As String = "C:\My_setting\3GX"
+    Private setting_folder As String = "C:\My_setting\3GX"
     Public msgbox_num As Integer
     Private saFilePathArray() As String
     Private flg_file_exist As Boolean
@@ -137,7 +137,7 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub ComboBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox2.MouseClick, ComboBox2.MouseDown
         ' Mono's ComboBox raises MouseDown but never MouseClick, so the list is refreshed on both.
-        subGetFolderAllTxtFileName(Me.file_na, Me.saFilePathArray)
+        subGetFolderAllTxtFileName(Me.setting_folder, Me.saFilePathArray)
         Dim SepPos As Int16 : SepPos = 0
         Dim i As Integer
         If flg_file_exist = True Then
@@ -168,7 +168,7 @@ Partial Public Class Form2
         End If
 
         ' The folder is scanned again, and this second result decides what is removed.
-        subGetFolderAllTxtFileName(Me.file_na, Me.saFilePathArray)
+        subGetFolderAllTxtFileName(Me.setting_folder, Me.saFilePathArray)
         If flg_file_exist = True Then
             Dim tmpFileName(saFilePathArray.Length - 1) As String
             Dim b As UInt16

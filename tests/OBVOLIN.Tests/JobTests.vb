@@ -275,7 +275,7 @@ Public Class JobTests
         IO.File.WriteAllText(Path.Combine(dir, "heli.txt"), "")
         WithForm(
             Sub(f)
-                GetType(Form2).GetField("file_na", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir)
+                GetType(Form2).GetField("setting_folder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir)
                 Raise(f.ComboBox2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                 Assert.Equal({"Default 1", "Default 2", "heli"}, f.ComboBox2.Items.Cast(Of String)())
                 ' A folder with files but no .txt drops the stale name.

@@ -171,7 +171,7 @@ Public Class RuleTests
         Next
         WithForm(
             Sub(f)
-                GetType(Form2).GetField("file_na", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir)
+                GetType(Form2).GetField("setting_folder", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, dir)
                 Dim listed = Function()
                                  Raise(f.ComboBox2, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                                  Return f.ComboBox2.Items.Cast(Of String)().OrderBy(Function(n) n, StringComparer.Ordinal).ToArray()

@@ -139,6 +139,7 @@ Namespace Infragistics.Win.UltraWinTabControl
                             If _owner.Tabs(i).Visible Then place += 1
                         Next
                         _owner.TabPages.Insert(place, _tabPage)
+                        If _owner.ActiveTab IsNot Nothing AndAlso _owner.ActiveTab.Visible Then _owner.SelectedTab = _owner.ActiveTab.TabPage
                     End Sub)
             End Set
         End Property

@@ -248,6 +248,12 @@ Public Class JobTests
                 Assert.True(f.Main_Group.Tabs(6).Visible And f.Main_Group.Tabs(9).Visible)
                 Assert.True(f.Read_Btn_Clicked)
             End Sub)
+        WithForm(
+            Sub(f)
+                f.Main_Group.Tabs(10).Selected = True
+                f.Read_Btn.PerformClick()
+                Assert.Same(f.Main_Group.Tabs(10).TabPage, f.Main_Group.SelectedTab)
+            End Sub)
     End Sub
 
     <Fact>
